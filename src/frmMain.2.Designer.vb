@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Menu_Start As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripContainer1 As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents PlikToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModułToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PomocToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Menu_Koszty As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Menu_Przypomnienia As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Menu_ZmianyOpon As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Menu_Kartoteki As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Menu_Statystyka As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plik_NowyPlikDanychToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Plik_WybierzPlikDanychToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Plik_ZakończToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Modul_StronaGłównaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Modul_KosztyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Modul_PrzypomnieniaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Modul_ZmianyOponToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Modul_KartotekiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Modul_StaystykaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pomoc_OProgramieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel_Main_Bottom As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Main_Top As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Main_Left As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Main_Top_Right As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Main_Top_Left As System.Windows.Forms.Panel
+    Friend WithEvents lblTop As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_Top As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelMain_Prawy_Kartoteki As System.Windows.Forms.Panel
+    Friend WithEvents TableLayout_Kartoteki As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel1_Kartoteki As System.Windows.Forms.Panel
+    Friend WithEvents Label1_Kartoteki_Text As System.Windows.Forms.Label
+    Friend WithEvents Label1_Kartoteki_Title As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1_Kartoteki As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2_Kartoteki As System.Windows.Forms.Panel
+    Friend WithEvents Label2_Kartoteki_Text As System.Windows.Forms.Label
+    Friend WithEvents Label2_Kartoteki_Title As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2_Kartoteki As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3_Kartoteki As System.Windows.Forms.Panel
+    Friend WithEvents Label3_Kartoteki_Text As System.Windows.Forms.Label
+    Friend WithEvents Label3_Kartoteki_Title As System.Windows.Forms.Label
+End Class
