@@ -350,6 +350,10 @@ Namespace Global.System.Data.OleDb
         Private Function Read(cmd As SqliteCommand) As DataTable
             Dim t As New DataTable
             Using r As SqliteDataReader = cmd.ExecuteReader()
+                Dim declared(r.FieldCount - 1) As Type
+                For i As Integer = 0 To r.FieldCount - 1
+                    If r.GetDataTypeName(i) <> "" Then declared(i) = r.GetFieldType(i)
+                Next
                 Dim rows As New List(Of Object())
                 While r.Read()
                     Dim vals(r.FieldCount - 1) As Object
@@ -357,15 +361,16 @@ Namespace Global.System.Data.OleDb
                     rows.Add(vals)
                 End While
                 For i As Integer = 0 To r.FieldCount - 1
-                    Dim ty As Type = Nothing
-                    If r.GetDataTypeName(i) <> "" AndAlso rows.Count = 0 Then ty = r.GetFieldType(i)
+                    Dim ty As Type = declared(i)
                     For Each vals As Object() In rows
+                        If declared(i) IsNot Nothing Then Exit For
                         Dim vt As Type = vals(i).GetType()
                         If vt Is GetType(DBNull) OrElse vt Is ty Then Continue For
                         If ty Is Nothing OrElse vt Is GetType(String) OrElse (vt Is GetType(Double) AndAlso ty IsNot GetType(String)) Then ty = vt
                     Next
                     If ty Is Nothing OrElse ty Is GetType(DBNull) Then ty = GetType(String)
-                    If ty Is GetType(Long) AndAlso rows.All(Function(v) IsDBNull(v(i)) OrElse JetValue(v(i)).GetType() Is GetType(Integer)) Then ty = GetType(Integer)
+                    Dim col As Integer = i
+                    If ty Is GetType(Long) AndAlso rows.All(Function(v) IsDBNull(v(col)) OrElse JetValue(v(col)).GetType() Is GetType(Integer)) Then ty = GetType(Integer)
                     Dim name As String = r.GetName(i), n As Integer = 0
                     While t.Columns.Contains(name)
                         n += 1
