@@ -13,7 +13,7 @@ CREATE TABLE tblKoszty_Head (
   KHead_Kierowca INT,
   KHead_Notatka TEXT COLLATE NOCASE,
   KHead_Waluta INT,
-  KHead_CzyKosztEksploatacyjny BIT NOT NULL DEFAULT 0
+  KHead_CzyKosztEksploatacyjny BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE tblKoszty_Elem (
@@ -34,7 +34,7 @@ CREATE TABLE tblTankowanie (
   Tank_OdOst_Ilkm INT,
   Tank_SpalaniePaliwo DOUBLE,
   Tank_SpalanieKoszt DOUBLE,
-  Tank_CzyDoPelna BIT NOT NULL DEFAULT 0,
+  Tank_CzyDoPelna BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Tank_Opony INT,
   Tank_StylJazdy INT,
   Tank_KompSpalanie DOUBLE,
@@ -62,7 +62,7 @@ CREATE TABLE tblPojazdy (
   Pojazd_Status INT,
   Pojazd_Kierowca_Dom INT,
   Pojazd_Paliwo_Dom INT,
-  Poj_Nieaktywny BIT NOT NULL DEFAULT 0,
+  Poj_Nieaktywny BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Pojazd_RodzajPaliwa INT,
   Poj_SkrzyniaBiegowTyp INT,
   Poj_SkrzyniaBiegowIlosc INT,
@@ -111,13 +111,13 @@ CREATE TABLE tblPolisy (
   Polisa_WaznaOd DATETIME,
   Polisa_WaznaDo DATETIME,
   Polisa_Uwagi TEXT COLLATE NOCASE,
-  Polisa_OC BIT NOT NULL DEFAULT 0,
+  Polisa_OC BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Polisa_OC_Stawka CURRENCY,
   Polisa_OC_Znizka DOUBLE,
-  Polisa_AC BIT NOT NULL DEFAULT 0,
+  Polisa_AC BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Polisa_AC_Stawka CURRENCY,
   Polisa_AC_Znizka DOUBLE,
-  Polisa_NNW BIT NOT NULL DEFAULT 0,
+  Polisa_NNW BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Polisa_NNW_Stawka CURRENCY,
   Polisa_NNW_Znizka DOUBLE
 );
@@ -126,10 +126,10 @@ CREATE TABLE tblPolisy (
 CREATE TABLE tblKontakty (
   Kontakt_Id INTEGER PRIMARY KEY AUTOINCREMENT,
   Kntk_Grupa TEXT COLLATE NOCASE,
-  Kntkt_CzyFirma BIT NOT NULL DEFAULT 0,
-  Kntkt_CzyOsoba BIT NOT NULL DEFAULT 0,
-  Kntkt_CzyKierowca BIT NOT NULL DEFAULT 0,
-  Kntkt_CzyStacjaBenz BIT NOT NULL DEFAULT 0,
+  Kntkt_CzyFirma BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  Kntkt_CzyOsoba BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  Kntkt_CzyKierowca BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  Kntkt_CzyStacjaBenz BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Kntkt_NazwaKrotka TEXT COLLATE NOCASE,
   Kntkt_NazwaPelna TEXT COLLATE NOCASE,
   Kntkt_Ulica TEXT COLLATE NOCASE,
@@ -169,7 +169,7 @@ CREATE TABLE tblKontakty (
   Kntkt_DO_WydanyPrzez TEXT COLLATE NOCASE,
   Kntkt_DO_DataWydania DATETIME,
   Kntkt_DO_DataWaznosci DATETIME,
-  Kntkt_Nieaktywny BIT NOT NULL DEFAULT 0
+  Kntkt_Nieaktywny BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 -- Goods, cost categories and lookup groups
@@ -216,12 +216,12 @@ CREATE TABLE tblOpony (
   Op_LimitLat INT,
   Op_PrzejechaneKm INT,
   Op_IlDniUzytkowania INT,
-  Op_Zuzyta BIT NOT NULL DEFAULT 0,
+  Op_Zuzyta BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Op_DataWycofania DATETIME,
   Op_IlSzt INT,
   Op_CenaSzt CURRENCY,
   Op_WartKpl CURRENCY,
-  Op_Bieznikowana BIT NOT NULL DEFAULT 0
+  Op_Bieznikowana BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE tblOponaZmiany (
@@ -243,7 +243,7 @@ CREATE TABLE tblPrzypomnienia (
   Przypomnij_Przebieg INT,
   Przypomnij_Data DATETIME,
   Przypomnij_Notatka TEXT COLLATE NOCASE,
-  Przypomnij_Wykonane BIT NOT NULL DEFAULT 0
+  Przypomnij_Wykonane BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE tmpPrzypomnienia (
