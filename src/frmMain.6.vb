@@ -375,7 +375,11 @@ Partial Public Class frmMain
                              Point.Empty, rect.Size)
         End Using
         ' (4) save to file
-        bmp.Save(fileName, Imaging.ImageFormat.Png)
+        ' Mono: libgdiplus opens a file name itself, where MONO_IOMAP does not map "C:\"; a
+        ' managed stream is mapped.
+        Using fs As IO.Stream = IO.File.Create(fileName)
+            bmp.Save(fs, Imaging.ImageFormat.Png)
+        End Using
     End Sub
 
     '************************

@@ -138,7 +138,7 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly Renamed As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
             {"Year", "jetyear"}, {"Month", "jetmonth"}, {"Format", "jetformat"}, {"DateDiff", "jetdatediff"},
-            {"First", "jetfirst"}, {"IIf", "iif"}}
+            {"First", "jetfirst"}, {"IIf", "iif"}, {"Round", "jetround"}}
 
         ''' <summary>Jet gives Long (Int32) where SQLite gives Int64.</summary>
         Friend Function JetValue(v As Object) As Object
@@ -407,6 +407,16 @@ Namespace Global.System.Data.OleDb
             If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
             If Convert.ToDouble(args(1)) = 0 Then Throw New DivideByZeroException("Division by zero")
             Return Convert.ToDouble(args(0)) / Convert.ToDouble(args(1))
+        End Function
+    End Class
+
+    <SqliteFunction(Name:="jetround", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+    Public Class JetRoundFunction
+        Inherits SqliteFunction
+        ' Jet's Round (VBA's): a half goes to the even digit.
+        Public Overrides Function Invoke(args() As Object) As Object
+            If IsDBNull(args(0)) Then Return DBNull.Value
+            Return Math.Round(Convert.ToDouble(args(0)), If(args.Length > 1, Convert.ToInt32(args(1)), 0))
         End Function
     End Class
 
