@@ -6,16 +6,15 @@ Module Globals
     Public Property SciazkaBazy As String
 
     ''' <summary>
-    ''' Mono: BindingContext(...).EndCurrentEdit does not pull values from the controls, so a value
-    ''' set by code on a control the user never focused would not reach the row. A form calls this
-    ''' before it ends its edit: every binding of its controls writes its value.
+    ''' Mono: EndCurrentEdit does not pull values from the controls, so a value set by code on a
+    ''' control the user never focused would not reach the row. A form calls this with its binding
+    ''' manager before it ends its edit: each binding writes its control's value, in the order the
+    ''' bindings were added; an empty control writes nothing (Mono cannot parse it into a number and
+    ''' would write 0001-01-01 into a date).
     ''' </summary>
-    Public Sub ZapiszPowiazania(ByVal ctl As Control)
-        For Each b As Binding In ctl.DataBindings
-            b.WriteValue()
-        Next
-        For Each c As Control In ctl.Controls
-            ZapiszPowiazania(c)
+    Public Sub ZapiszPowiazania(ByVal bm As BindingManagerBase)
+        For Each b As Binding In bm.Bindings
+            If b.Control.Text <> "" Then b.WriteValue()
         Next
     End Sub
 

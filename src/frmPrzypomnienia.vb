@@ -29,7 +29,8 @@ Public Class frmPrzypomnienia
             Przypomnij_IdPojazduTextBox.DataBindings.Add(New Binding("Text", ds, "Przypomnienia.Przypomnij_IdPojazdu"))
             cmbPojazd.DataBindings.Add(New Binding("SelectedValue", ds, "Przypomnienia.Przypomnij_IdPojazdu"))
             Przypomnij_PrzebiegTextBox.DataBindings.Add(New Binding("Text", ds, "Przypomnienia.Przypomnij_Przebieg"))
-            Przypomnij_DataDateTimePicker.DataBindings.Add(New Binding("Text", ds, "Przypomnienia.Przypomnij_Data"))
+            ' Mono: the picker's Text takes only its own display format, so a date binds to Value (Null shows today).
+            Przypomnij_DataDateTimePicker.DataBindings.Add(New Binding("Value", ds, "Przypomnienia.Przypomnij_Data", True, DataSourceUpdateMode.OnValidation, Date.Today))
             Przypomnij_NotatkaRichTextBox.DataBindings.Add(New Binding("Text", ds, "Przypomnienia.Przypomnij_Notatka"))
 
             ' Tables(0) must be the Przypomnienia table with at least one row. A DBNull flag is
@@ -76,7 +77,7 @@ Public Class frmPrzypomnienia
             If Value = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Value
+                .SelectedValue = CInt(Value) ' Mono: the list's Id is an Integer.
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -84,6 +85,8 @@ Public Class frmPrzypomnienia
     End Sub
 
     Private Sub frmPrzypomnienia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono: an empty box bound to a number column keeps the focus, so the hidden id boxes take none.
+        Przypomnij_IdTextBox.TabStop = False : Przypomnij_IdPojazduTextBox.TabStop = False
         frmInit()
         FillComboBoxes()
     End Sub
@@ -102,6 +105,11 @@ Public Class frmPrzypomnienia
 
         ' Pushes pending control values into the row; otherwise the last edited field may not
         ' reach the save.
+        ' Mono: EndCurrentEdit does not pull the control values. An empty box is left Null (writing
+        ' it to a number column throws).
+        For Each b As Binding In Me.BindingContext(dsPrzypomnienia, "Przypomnienia").Bindings
+            If b.Control.Text <> "" Then b.WriteValue()
+        Next
         Me.BindingContext(dsPrzypomnienia, "Przypomnienia").EndCurrentEdit()
 
         clsData.DataModule.SavePrzypomnienia(dsPrzypomnienia)

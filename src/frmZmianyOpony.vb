@@ -70,7 +70,7 @@ Public Class frmZmianyOpony
             If PoprwejszaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = PoprwejszaWartosc
+                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -96,7 +96,7 @@ Public Class frmZmianyOpony
             If PoprwejszaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = PoprwejszaWartosc
+                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -110,7 +110,7 @@ Public Class frmZmianyOpony
             If PoprwejszaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = PoprwejszaWartosc
+                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -123,19 +123,19 @@ Public Class frmZmianyOpony
         Dim PoprwejszaWartosc As String
         clsCmbSrc.DataModule = New clsCmbSrc
 
-        ' In edit mode the lists are built for this change and its current tyre, so the saved
-        ' selection can be shown.
-        Dim OpZmiana_Id As String = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_Id")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_Id"))
+        ' In edit mode the lists are built for the chosen vehicle and the current tyre, so the
+        ' saved selection can be shown.
+        Dim OpPojazdId As String = OpPojazdIdComboBox.SelectedValue
 
         With OpZmana_OpZdejmowanaComboBox
             PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana"))
-            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpZmiana_Id, PoprwejszaWartosc).Tables(0)
+            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprwejszaWartosc).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
             If PoprwejszaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = PoprwejszaWartosc
+                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -143,13 +143,13 @@ Public Class frmZmianyOpony
         End With
         With OpZmiana_OpZalozonaComboBox
             PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona"))
-            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpZmiana_Id, PoprwejszaWartosc).Tables(0)
+            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprwejszaWartosc).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
             If PoprwejszaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = PoprwejszaWartosc
+                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -278,6 +278,11 @@ Public Class frmZmianyOpony
         Dim PojId As String = OpPojazdIdComboBox.SelectedValue
         If PojId <> "" Then
             PrzebiegOponyOdOstZamiany()
+            ' Mono: EndCurrentEdit does not pull the control values (the km and days above are set
+            ' by code). An empty box is left Null (writing it to a number or date column throws).
+            For Each b As Binding In Me.BindingContext(dsZminayOpony, "ZmianyOpony").Bindings
+                If b.Control.Text <> "" Then b.WriteValue()
+            Next
             Me.BindingContext(dsZminayOpony, "ZmianyOpony").EndCurrentEdit()
             clsData.DataModule.SaveZmianyOpony(dsZminayOpony)
             AktualizujPrzebiegOpony()
@@ -307,8 +312,8 @@ Public Class frmZmianyOpony
     Private Sub OpPojazdIdComboBox_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpPojazdIdComboBox.SelectedValueChanged
         If CzyNowyRekord = True Then
             If CzyPojZaladowane = False Then
+                CzyPojZaladowane = True ' Mono: set first, FillComboBoxes raises this event again.
                 FillComboBoxes()
-                CzyPojZaladowane = True
             End If
 
             FillComboboxesOpony()

@@ -100,7 +100,7 @@ Public Class frm_Kartoteki_Opony
         Else
             ' Set only after DataSource and ValueMember, so the value is matched against the
             ' loaded Id column.
-            cmb.SelectedValue = CmbSelValue
+            cmb.SelectedValue = CInt(CmbSelValue) ' Mono: the list's Id is an Integer.
         End If
         'smart search
         cmb.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -115,7 +115,7 @@ Public Class frm_Kartoteki_Opony
         If CmbSelValue = "" Then
             cmb.SelectedValue = 0
         Else
-            cmb.SelectedValue = CmbSelValue
+            cmb.SelectedValue = CInt(CmbSelValue) ' Mono: the list's Id is an Integer.
         End If
         'smart search
         cmb.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -128,6 +128,7 @@ Public Class frm_Kartoteki_Opony
     Private Sub frm_Kartoteki_Opony_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' LoadData must be called before the form is shown, since both calls read CzyNowyRekord
         ' and dsOpony.
+        Op_IdTextBox.TabStop = False ' Mono: an empty box bound to a number column keeps the focus.
         frmInit()
         FillComboBoxes()
     End Sub
@@ -150,6 +151,11 @@ Public Class frm_Kartoteki_Opony
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Pushes the focused control's pending value into the row; without this the last edit may
         ' not be saved.
+        ' Mono: EndCurrentEdit does not pull the control values. An empty box is left Null (writing
+        ' it to a number or date column throws or writes 0001-01-01).
+        For Each b As Binding In Me.BindingContext(dsOpony, "Opony").Bindings
+            If b.Control.Text <> "" Then b.WriteValue()
+        Next
         Me.BindingContext(dsOpony, "Opony").EndCurrentEdit()
         clsData.DataModule.SaveOpony(dsOpony)
         Me.Close()
