@@ -105,11 +105,8 @@ Public Class frmPrzypomnienia
 
         ' Pushes pending control values into the row; otherwise the last edited field may not
         ' reach the save.
-        ' Mono: EndCurrentEdit does not pull the control values. An empty box is left Null (writing
-        ' it to a number column throws).
-        For Each b As Binding In Me.BindingContext(dsPrzypomnienia, "Przypomnienia").Bindings
-            If b.Control.Text <> "" Then b.WriteValue()
-        Next
+        ' Mono: EndCurrentEdit does not pull the control values.
+        ZapiszPowiazania(Me.BindingContext(dsPrzypomnienia, "Przypomnienia"))
         Me.BindingContext(dsPrzypomnienia, "Przypomnienia").EndCurrentEdit()
 
         clsData.DataModule.SavePrzypomnienia(dsPrzypomnienia)

@@ -279,10 +279,8 @@ Public Class frmZmianyOpony
         If PojId <> "" Then
             PrzebiegOponyOdOstZamiany()
             ' Mono: EndCurrentEdit does not pull the control values (the km and days above are set
-            ' by code). An empty box is left Null (writing it to a number or date column throws).
-            For Each b As Binding In Me.BindingContext(dsZminayOpony, "ZmianyOpony").Bindings
-                If b.Control.Text <> "" Then b.WriteValue()
-            Next
+            ' by code).
+            ZapiszPowiazania(Me.BindingContext(dsZminayOpony, "ZmianyOpony"))
             Me.BindingContext(dsZminayOpony, "ZmianyOpony").EndCurrentEdit()
             clsData.DataModule.SaveZmianyOpony(dsZminayOpony)
             AktualizujPrzebiegOpony()

@@ -151,11 +151,8 @@ Public Class frm_Kartoteki_Opony
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Pushes the focused control's pending value into the row; without this the last edit may
         ' not be saved.
-        ' Mono: EndCurrentEdit does not pull the control values. An empty box is left Null (writing
-        ' it to a number or date column throws or writes 0001-01-01).
-        For Each b As Binding In Me.BindingContext(dsOpony, "Opony").Bindings
-            If b.Control.Text <> "" Then b.WriteValue()
-        Next
+        ' Mono: EndCurrentEdit does not pull the control values.
+        ZapiszPowiazania(Me.BindingContext(dsOpony, "Opony"))
         Me.BindingContext(dsOpony, "Opony").EndCurrentEdit()
         clsData.DataModule.SaveOpony(dsOpony)
         Me.Close()
