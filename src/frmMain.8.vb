@@ -195,7 +195,9 @@ Partial Public Class frmMain
                                 clsLogFile.DataModule.ErrHandle(Err)
                             End Try
                         Case 2
+                            TreeView1_DoubleClick(TreeView1, EventArgs.Empty)
                         Case 3
+                            MsgBox("W przygotowaniu")
                     End Select
 
                 Case "Grupy"

@@ -71,7 +71,8 @@ Public Class frmPolisy
             Me.Text = "Dodaj polisę"
             ' A new policy belongs to the vehicle passed to LoadData, so the choice is fixed and
             ' locked.
-            Pojazd_IdComboBox.SelectedValue = Pojazd
+            ' Mono: CInt, the list's Id type.
+            Pojazd_IdComboBox.SelectedValue = CInt(Pojazd)
             Pojazd_IdComboBox.Enabled = False
         Else
             Me.Text = "Edytuj polisę"
@@ -79,6 +80,7 @@ Public Class frmPolisy
     End Sub
 
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         clsCmbSrc.DataModule = New clsCmbSrc
         Dim cmbValue As String
 
@@ -93,7 +95,7 @@ Public Class frmPolisy
             If cmbValue = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = cmbValue
+                .SelectedValue = CInt(cmbValue)
             End If
 
             .DropDownStyle = ComboBoxStyle.Simple
@@ -108,7 +110,7 @@ Public Class frmPolisy
             If cmbValue = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = cmbValue
+                .SelectedValue = CInt(cmbValue)
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -124,7 +126,7 @@ Public Class frmPolisy
             If cmbValue = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = cmbValue
+                .SelectedValue = CInt(cmbValue)
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -175,6 +177,8 @@ Public Class frmPolisy
 
         ' This pushes edits still held in the bound controls into the row, so the field edited
         ' last is not lost from the save.
+        ' Mono: EndCurrentEdit does not pull the controls' values.
+        ZapiszPowiazania(Me.BindingContext(dsPolisy, "Polisy"))
         Me.BindingContext.Item(dsPolisy, "Polisy").EndCurrentEdit()
         clsData.DataModule.SavePolisy(dsPolisy)
 

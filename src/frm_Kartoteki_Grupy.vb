@@ -56,7 +56,7 @@ Public Class frm_Kartoteki_Grupy
     Sub FillComboBoxes()
         With Kmb_GrupaComboBox
             Dim gId As String
-            gId = IIf(WybranaGrupa = "", 0, WybranaGrupa)
+            gId = IIf(WybranaGrupa = "", dsGrupy.Tables(0).Rows(0)("Kmb_Grupa").ToString, WybranaGrupa)
             clsCmbSrc.DataModule = New clsCmbSrc
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Grupy.Tables(0)
             .ValueMember = "Id"
@@ -98,6 +98,8 @@ Public Class frm_Kartoteki_Grupy
 
         ' Commits the pending edit of the current Grupy row into the DataSet; without it the
         ' values just typed stay in the edit buffer and are not saved.
+        ' Mono: EndCurrentEdit does not pull the controls' values.
+        ZapiszPowiazania(Me.BindingContext(dsGrupy, "Grupy"))
         Me.BindingContext(dsGrupy, "Grupy").EndCurrentEdit()
         clsData.DataModule.SaveGrupy(dsGrupy)
         Me.Close()

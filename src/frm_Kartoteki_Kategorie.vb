@@ -46,7 +46,8 @@ Public Class frm_Kartoteki_Kategorie
         If CzyNowyRekord = True Then
             Me.Text = "Dodaj kategorię"
             'IdKategorii - to Id ktore przachowalem i z niego robie Defaulta
-            IdNadKategoriiComboBox.SelectedValue = IdKategorii
+            ' Mono: CInt, the list's Id type.
+            IdNadKategoriiComboBox.SelectedValue = CInt(IdKategorii)
             ' For a new record, the level comes from the caller rather than from the bound row.
             PoziomTextBox.Text = Poziom
 
@@ -60,6 +61,7 @@ Public Class frm_Kartoteki_Kategorie
 
     End Sub
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         clsCmbSrc.DataModule = New clsCmbSrc
 
         With IdNadKategoriiComboBox
@@ -73,7 +75,7 @@ Public Class frm_Kartoteki_Kategorie
             If strIdNadKategorii = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = strIdNadKategorii
+                .SelectedValue = CInt(strIdNadKategorii)
             End If
             .DropDownStyle = ComboBoxStyle.Simple
         End With
@@ -116,7 +118,6 @@ Public Class frm_Kartoteki_Kategorie
             Case Else
 
         End Select
-        MsgBox(sql)
         Adapter = New OleDbDataAdapter(sql, Connection)
         Adapter.Fill(DsKategoria, sql)
         ' The WHERE clause also checks the level. A parent whose stored level differs from the one
@@ -158,6 +159,8 @@ Public Class frm_Kartoteki_Kategorie
 
         ' This must run after SzukajPoziom0. Only then does the Poziom0Id just written to the
         ' bound text box reach the row before SaveKategorie.
+        ' Mono: EndCurrentEdit does not pull the controls' values.
+        ZapiszPowiazania(Me.BindingContext(DdsKat, "Kategorie"))
         Me.BindingContext(DdsKat, "Kategorie").EndCurrentEdit()
         clsData.DataModule.SaveKategorie(DdsKat)
         Me.Close()

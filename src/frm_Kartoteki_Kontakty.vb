@@ -97,6 +97,7 @@ Public Class frm_Kartoteki_Kontakty
 
     End Sub
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         Dim CustID As String
         clsCmbSrc.DataModule = New clsCmbSrc
         With Me.cmbWaluta
@@ -110,7 +111,7 @@ Public Class frm_Kartoteki_Kontakty
                 ' 0 is the "no currency" value that btnOK_Click refuses to save.
                 .SelectedValue = 0
             Else
-                .SelectedValue = CustID
+                .SelectedValue = CInt(CustID)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -176,6 +177,8 @@ Public Class frm_Kartoteki_Kontakty
             ' Pushes the edit still pending in the focused control into the DataRow. Without it
             ' the last typed field would not reach SaveKontakt. The key (dsKontakty, "Kontakty")
             ' must match the data source and table used by the bindings.
+            ' Mono: EndCurrentEdit does not pull the controls' values.
+            ZapiszPowiazania(Me.BindingContext(Me.dsKontakty, "Kontakty"))
             Me.BindingContext(Me.dsKontakty, "Kontakty").EndCurrentEdit()
             clsData.DataModule.SaveKontakt(Me.dsKontakty)
             Me.Close()

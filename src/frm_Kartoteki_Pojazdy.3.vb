@@ -2,6 +2,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
     Inherits System.Windows.Forms.Form
 
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         ' DataModule is reached through the class name, so this replaces the instance for every
         ' caller that uses it.
         clsCmbSrc.DataModule = New clsCmbSrc
@@ -21,7 +22,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             ' Suggestions come only from items already in the bound list.
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -36,7 +37,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -52,7 +53,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -66,7 +67,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -80,7 +81,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -94,7 +95,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -108,7 +109,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -124,7 +125,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -138,7 +139,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -152,7 +153,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -166,7 +167,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -180,7 +181,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -194,7 +195,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             If Tmp = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = Tmp
+                .SelectedValue = CInt(Tmp)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems

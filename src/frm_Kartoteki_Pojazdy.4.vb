@@ -154,6 +154,8 @@ Partial Public Class frm_Kartoteki_Pojazdy
         Else
             ' This commits the edit still pending in the bound controls to the Pojazdy row.
             ' Without it the last changed field is not saved.
+            ' Mono: EndCurrentEdit does not pull the controls' values.
+            ZapiszPowiazania(Me.BindingContext(dsPojazdy, "Pojazdy"))
             Me.BindingContext(dsPojazdy, "Pojazdy").EndCurrentEdit()
             clsData.DataModule.SavePojazdy(dsPojazdy)
             Me.Close()
@@ -394,6 +396,22 @@ Partial Public Class frm_Kartoteki_Pojazdy
     End Sub
 
     Private Sub SplitRodzajPojazdu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SplitRodzajPojazdu.Click
+        If Poj_RodzajPojComboBox.Text = "" Then
+            DodajGrupe("Rodzaj pojazdu")
+        Else
+            EdytujGrupe(Poj_RodzajPojComboBox.SelectedValue)
+        End If
+    End Sub
+
+    Private Sub EdytujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdytujToolStripMenuItem.Click
+        DodajGrupe("Rodzaj pojazdu")
+    End Sub
+
+    Private Sub EdytujToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdytujToolStripMenuItem1.Click
+        EdytujGrupe(Poj_RodzajPojComboBox.SelectedValue)
+    End Sub
+
+    Private Sub SplitPaliwo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SplitPaliwo.Click
         Dim Id As Long
         Dim ds As DataSet
         Dim frm As frm_Kartoteki_Towary

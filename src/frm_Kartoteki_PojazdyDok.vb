@@ -42,13 +42,15 @@ Public Class frm_Kartoteki_PojazdyDok
             Me.Text = "Dodaj dokument pojazdu"
             ' A new document always belongs to the vehicle passed to LoadData, so the choice is
             ' locked.
-            Me.DokPojazdIdComboBox.SelectedValue = Pojazd
+            ' Mono: CInt, the list's Id type.
+            Me.DokPojazdIdComboBox.SelectedValue = CInt(Pojazd)
             Me.DokPojazdIdComboBox.Enabled = False
         Else
             Me.Text = "Edytuj dokument pojazdu"
         End If
     End Sub
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         clsCmbSrc.DataModule = New clsCmbSrc
         With Me.DokPojazdIdComboBox
             ' Read before DataSource is assigned, because assigning the list can change the
@@ -60,7 +62,7 @@ Public Class frm_Kartoteki_PojazdyDok
             If SelectedValue = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = SelectedValue
+                .SelectedValue = CInt(SelectedValue)
             End If
             .DropDownStyle = ComboBoxStyle.Simple
         End With
@@ -72,7 +74,7 @@ Public Class frm_Kartoteki_PojazdyDok
             If SelectedValue = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = SelectedValue
+                .SelectedValue = CInt(SelectedValue)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -115,6 +117,8 @@ Public Class frm_Kartoteki_PojazdyDok
             Exit Sub
         End If
         ' Commits the pending edit into the row, or the last edited field would not be saved.
+        ' Mono: EndCurrentEdit does not pull the controls' values.
+        ZapiszPowiazania(Me.BindingContext(dsDok, "PojazdyDok"))
         Me.BindingContext(dsDok, "PojazdyDok").EndCurrentEdit()
         clsData.DataModule.SavePojazdyDok(dsDok)
         Me.Close()

@@ -48,7 +48,8 @@ Public Class frm_Kartoteki_Towary
         If CzyNowyRekord Then
             Me.Text = "Dodaj towar"
             If Kategoria > 0 Then
-                cmbRodzajKosztu.SelectedValue = Kategoria
+                ' Mono: CInt, the list's Id type.
+                cmbRodzajKosztu.SelectedValue = CInt(Kategoria)
             End If
             Towar_VATTextBox.Text = 0.23
 
@@ -61,6 +62,7 @@ Public Class frm_Kartoteki_Towary
 
 
     Public Sub FillComboBoxes()
+        ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         clsCmbSrc.DataModule = New clsCmbSrc
         With cmbTowar_jm 'Ustawienie obiektow ComboBoxu, dla danej kolumny 
             ' DBNull becomes 0, which converts to "0", so the empty branch runs only for an empty
@@ -72,7 +74,7 @@ Public Class frm_Kartoteki_Towary
             If lID = "" Then
                 .SelectedIndex = 1
             Else
-                .SelectedValue = lID
+                .SelectedValue = CInt(lID)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -86,7 +88,7 @@ Public Class frm_Kartoteki_Towary
             If lID = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = lID
+                .SelectedValue = CInt(lID)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -100,7 +102,7 @@ Public Class frm_Kartoteki_Towary
             If lID = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = lID
+                .SelectedValue = CInt(lID)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -150,6 +152,8 @@ Public Class frm_Kartoteki_Towary
         End If
         ' Pushes the values still pending in the bound controls into the current row, so the save
         ' sees the last edit.
+        ' Mono: EndCurrentEdit does not pull the controls' values.
+        ZapiszPowiazania(Me.BindingContext(dsTowary, "Towary"))
         Me.BindingContext(dsTowary, "Towary").EndCurrentEdit()
 
         clsData.DataModule.SaveTowary(dsTowary)

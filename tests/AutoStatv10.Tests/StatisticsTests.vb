@@ -130,6 +130,7 @@ Public Class StatisticsTests
     Public Sub ExportWritesTheVisibleChartAsPngEvenWithASlashInTheTitle()
         Dim f As frmMain = StartMain(True)
         Try
+            f.Location = Point.Empty ' the export copies the chart from the screen
             f.PokazModul("Statystyki", "Spalanie")
             Pump(300)
             Dim plik As String = Path.Combine("C:", f.lblTop.Text.Replace("/", "_") & ".png")
