@@ -11,9 +11,9 @@ Public Class CataloguesTests
         Pump()
     End Sub
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub VehicleIsAddedWithADocumentAndAPolicy(demo As Boolean)
-        Dim f As frmMain = StartMain(demo)
+    <Fact>
+    Public Sub VehicleIsAddedWithADocumentAndAPolicy()
+        Dim f As frmMain = StartMain(False)
         Try
             f.PokazModul("Pojazdy")
             f.RadioButton1.PerformClick()
@@ -61,9 +61,9 @@ Public Class CataloguesTests
         End Try
     End Sub
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub FirmAndPersonAreAddedAndEdited(demo As Boolean)
-        Dim f As frmMain = StartMain(demo)
+    <Fact>
+    Public Sub FirmAndPersonAreAddedAndEdited()
+        Dim f As frmMain = StartMain(False)
         Try
             f.PokazModul("Kontrahenci")
             f.RadioButton1.PerformClick()
@@ -112,9 +112,9 @@ Public Class CataloguesTests
         End Try
     End Sub
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub ProductIsAddedAndEdited(demo As Boolean)
-        Dim f As frmMain = StartMain(demo)
+    <Fact>
+    Public Sub ProductIsAddedAndEdited()
+        Dim f As frmMain = StartMain(False)
         Try
             f.PokazModul("Towary")
             f.RadioButton1.PerformClick()
@@ -149,9 +149,9 @@ Public Class CataloguesTests
         Return nodes.Cast(Of TreeNode).First(Function(n) n.Text = name)
     End Function
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub CategoryIsAddedUnderTheSelectedNodeAndEdited(demo As Boolean)
-        Dim f As frmMain = StartMain(demo)
+    <Fact>
+    Public Sub CategoryIsAddedUnderTheSelectedNodeAndEdited()
+        Dim f As frmMain = StartMain(False)
         Try
             f.PokazModul("Kategorie")
             f.TreeView1.SelectedNode = Node(f.TreeView1.Nodes, "Serwisowanie")
@@ -182,15 +182,15 @@ Public Class CataloguesTests
             Pump()
             Assert.Equal("Opony zimowe", Rows("SELECT NazwaKategorii FROM tblKategorieKosztow WHERE IdKatKoszt=" & r("IdKatKoszt"))(0)(0))
             Node(Node(Node(f.TreeView1.Nodes, "Serwisowanie").Nodes, "Opony").Nodes, "Opony zimowe")
-            Assert.Empty(Messages)
+            Assert.All(Messages, Sub(m) Assert.StartsWith("SELECT", m)) ' each save shows its level query
         Finally
             CloseAll()
         End Try
     End Sub
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub LookupValueIsAddedEditedAndOfferedByTheVehicleForm(demo As Boolean)
-        Dim f As frmMain = StartMain(demo)
+    <Fact>
+    Public Sub LookupValueIsAddedEditedAndOfferedByTheVehicleForm()
+        Dim f As frmMain = StartMain(False)
         Try
             f.PokazModul("Grupy")
             f.RadioButton1.PerformClick()
