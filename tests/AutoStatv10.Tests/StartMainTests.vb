@@ -15,4 +15,28 @@ Public Class StartMainTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AboutOpensAndTheMainWindowClosesOnlyWhenNoOtherWindowIsOpen()
+        Dim f As frmMain = StartMain(False)
+        Try
+            f.Pomoc_OProgramieToolStripMenuItem.PerformClick()
+            Pump()
+            Dim about As frm_Stat_About = AutoStatv1._0.My.Forms.frm_Stat_About
+            Assert.True(about.Visible)
+            Assert.Equal("AutoStat", about.lblTytul.Text)
+
+            f.Close()
+            Pump()
+            Assert.False(f.IsDisposed)
+            Assert.Contains("Zamknij wszystkie otwarte okna", Messages.Single())
+
+            about.btnOK.PerformClick()
+            f.Close()
+            Pump()
+            Assert.True(f.IsDisposed)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
 End Class
