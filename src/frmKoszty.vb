@@ -59,7 +59,7 @@ Public Class frmKoszty
             Me.KHead_PojazdIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_PojazdId"))
             Me.cmbPojazd.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Koszty.KHead_PojazdId"))
             Me.KHead_DataKosztuTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_DataKosztu", True))
-            Me.KHead_PrzebiegTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Przebieg"))
+            Me.KHead_PrzebiegTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Przebieg", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
             Me.KHead_KontrahentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Kontrahent"))
             Me.cmbKontrahent.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Koszty.KHead_Kontrahent"))
             Me.KHead_OpisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Opis"))
@@ -70,8 +70,8 @@ Public Class frmKoszty
             Me.KHead_KierowcaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Kierowca"))
             Me.cmbKierowca.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Koszty.KHead_Kierowca"))
             Me.KHead_NotatkaRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Notatka"))
-            Me.cmbWaluta.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Koszty.KHead_Waluta"))
             Me.KHead_WalutaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Koszty.KHead_Waluta"))
+            Me.cmbWaluta.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Koszty.KHead_Waluta"))
             If Me.CzyNowyRekord Then
                 ' A Checked binding cannot take DBNull, so a new row gets False before the check
                 ' box is bound. Rows(0) must exist.
@@ -125,6 +125,7 @@ Public Class frmKoszty
         If CzyNowyRekord Then
 
             'Kończy edycję bieżącego rekordu oraz zatwierdza zmiany. 
+            ZapiszPowiazania(Me.BindingContext(dsKosztyHead, "Koszty")) ' Mono: EndCurrentEdit does not pull control values
             Me.BindingContext(dsKosztyHead, "Koszty").EndCurrentEdit()
 
             Dim id As Long
@@ -148,10 +149,13 @@ Public Class frmKoszty
     Private Sub KosztyHead_ZapiszBezWychodzenia()
 
         'Kończy edycję bieżącego rekordu oraz zatwierdza zmiany. 
+        ZapiszPowiazania(Me.BindingContext(dsKosztyHead, "Koszty")) ' Mono: EndCurrentEdit does not pull control values
         Me.BindingContext(dsKosztyHead, "Koszty").EndCurrentEdit()
 
         Dim id As Long
         id = clsData.DataModule.SaveKosztyHead(dsKosztyHead)
+        ' After an UPDATE the returned id is not the cost's; the saved row keeps its own id.
+        If Not CzyNowyRekord Then id = Me.KHead_IdTextBox.Text
         ' Clear bindings before rebinding to the reloaded DataSet, for the same reason as in
         ' KosztyHead_ZapiszNowy.
         KosztyBind_Cancel()
@@ -188,10 +192,10 @@ Public Class frmKoszty
             Me.cmbOpony.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Tankowanie.Tank_Opony"))
             Me.Tank_StylJazdyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_StylJazdy"))
             Me.cmbStylJazdy.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "Tankowanie.Tank_StylJazdy"))
-            Me.Tank_KompSpalanieTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompSpalanie"))
+            Me.Tank_KompSpalanieTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompSpalanie", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
             Me.Tank_KompCzasJazdyGodzTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompCzasJazdyGodz"))
             Me.Tank_KompCzasJazdyMinTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompCzasJazdyMin"))
-            Me.Tank_KompSredPredkTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompSredPredk"))
+            Me.Tank_KompSredPredkTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Tankowanie.Tank_KompSredPredk", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
         Catch ex1 As ArgumentException
             Me.BringToFront()
             MsgBox("Zamknij otwarte okno aby otworzyć nowe", MsgBoxStyle.Information)
@@ -270,7 +274,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -284,7 +288,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -300,7 +304,7 @@ Public Class frmKoszty
                 ' preselected.
                 .SelectedValue = Me.RodzajKosztu
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
         End With
 
@@ -312,7 +316,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -326,7 +330,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -340,7 +344,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -354,7 +358,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -368,7 +372,7 @@ Public Class frmKoszty
             If tmpVal = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = tmpVal
+                .SelectedValue = CInt(tmpVal) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -529,6 +533,7 @@ Public Class frmKoszty
                 Dim ds As DataSet
                 ds = clsData.DataModule.GetKosztyElem(Id)
                 .LoadData(ds, False, Me.KHead_IdTextBox.Text, Me.KHead_RodzajKosztuTextBox.Text)
+                AddHandler .Disposed, AddressOf frmKoszty_Activated ' Mono: no Activated without a window manager
                 .Show()
             End With
         Catch ex1 As ArgumentOutOfRangeException
@@ -548,6 +553,7 @@ Public Class frmKoszty
             Dim ds As DataSet
             ds = clsData.DataModule.AddKosztyElem
             .LoadData(ds, True, Me.KHead_IdTextBox.Text, Me.Cmb_RodzajKosztu.SelectedValue)
+            AddHandler .Disposed, AddressOf frmKoszty_Activated ' Mono: no Activated without a window manager
             ' The item form opens modally. Closing it reactivates this form, and Activated then
             ' reloads the list and the totals.
             .ShowDialog()
@@ -840,11 +846,13 @@ Public Class frmKoszty
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         'Koszty Head
+        ZapiszPowiazania(Me.BindingContext(dsKosztyHead, "Koszty")) ' Mono: EndCurrentEdit does not pull control values
         Me.BindingContext(dsKosztyHead, "Koszty").EndCurrentEdit()
         clsData.DataModule.SaveKosztyHead(dsKosztyHead)
 
         'Tankowanie
         If Me.TankowanieZaladowane = True Then
+            ZapiszPowiazania(Me.BindingContext(Me.dsTankowanie, "Tankowanie")) ' Mono: as above
             Me.BindingContext(Me.dsTankowanie, "Tankowanie").EndCurrentEdit()
             clsData.DataModule.SaveTankowanie(Me.dsTankowanie)
         End If
@@ -888,7 +896,7 @@ Public Class frmKoszty
 
         ' Changing the contractor switches the currency to the one stored for that contractor,
         ' then rebuilds the displayed total.
-        Me.cmbWaluta.SelectedValue = clsCmbSrc.DataModule.Kontakt_Waluta(Me.cmbKontrahent.SelectedValue)
+        Me.cmbWaluta.SelectedValue = CInt(clsCmbSrc.DataModule.Kontakt_Waluta(Me.cmbKontrahent.SelectedValue)) ' Mono: the list's Id is Integer
         Me.txtWBrutto.Text = Me.KHead_WartBruttoTextBox.Text & " " & Me.cmbWaluta.Text
 
     End Sub

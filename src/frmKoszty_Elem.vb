@@ -58,7 +58,7 @@ Public Class frmKoszty_Elem
                 ' instead of editing one.
                 .SelectedValue = 0
             Else
-                .SelectedValue = str
+                .SelectedValue = CInt(str) ' Mono: the list's Id is Integer
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -131,7 +131,7 @@ Public Class frmKoszty_Elem
         ' only gets its value from the binding.
         frmInit()
         FillComboBoxes()
-        txtVAT.Text = 0
+        cmbTowar_SelectedIndexChanged(cmbTowar, EventArgs.Empty) ' Mono: binding the list left the VAT at 0; take the product's
     End Sub
 
     Private Sub txtIlosc_Leave(sender As Object, e As EventArgs) Handles txtIlosc.Leave
@@ -179,9 +179,12 @@ Public Class frmKoszty_Elem
         Else
             ' Pushes pending control values into the current row; without this, the last edited
             ' field may be missing from the saved dataset.
+            ZapiszPowiazania(Me.BindingContext(dsKosztyElem, "KosztyElem")) ' Mono: EndCurrentEdit does not pull control values
             Me.BindingContext(dsKosztyElem, "KosztyElem").EndCurrentEdit()
             clsData.DataModule.SaveKosztyElem(dsKosztyElem)
+            Me.DialogResult = DialogResult.OK ' Mono: only this ends ShowDialog with the other forms enabled again
             Me.Close()
+            Me.Dispose() ' the default instance must not keep its bindings for the next item
         End If
     End Sub
 
