@@ -112,7 +112,6 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function Update(ds As DataSet, tableName As String) As Integer
-            If Inner Is Nothing Then Inner = New SqliteDataAdapter(SelectCommand.Create(SelectCommand.CommandText))
             Return Inner.Update(ds, tableName)
         End Function
 
@@ -362,13 +361,14 @@ Namespace Global.System.Data.OleDb
                 End While
                 For i As Integer = 0 To r.FieldCount - 1
                     Dim ty As Type = declared(i)
-                    For Each vals As Object() In rows
-                        If declared(i) IsNot Nothing Then Exit For
-                        Dim vt As Type = vals(i).GetType()
-                        If vt Is GetType(DBNull) OrElse vt Is ty Then Continue For
-                        If ty Is Nothing OrElse vt Is GetType(String) OrElse (vt Is GetType(Double) AndAlso ty IsNot GetType(String)) Then ty = vt
-                    Next
-                    If ty Is Nothing OrElse ty Is GetType(DBNull) Then ty = GetType(String)
+                    If ty Is Nothing Then
+                        For Each vals As Object() In rows
+                            Dim vt As Type = vals(i).GetType()
+                            If vt Is GetType(DBNull) OrElse vt Is ty Then Continue For
+                            If ty Is Nothing OrElse vt Is GetType(String) OrElse (vt Is GetType(Double) AndAlso ty IsNot GetType(String)) Then ty = vt
+                        Next
+                    End If
+                    If ty Is Nothing Then ty = GetType(String)
                     Dim col As Integer = i
                     If ty Is GetType(Long) AndAlso rows.All(Function(v) IsDBNull(v(col)) OrElse JetValue(v(col)).GetType() Is GetType(Integer)) Then ty = GetType(Integer)
                     Dim name As String = r.GetName(i), n As Integer = 0
