@@ -33,9 +33,9 @@ Public Class frmZmianyOpony
             Me.OpPojazdIdComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "ZmianyOpony.OpPojazdId"))
             Me.OpZmana_OpZdejmowanaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "ZmianyOpony.OpZmana_OpZdejmowana"))
             Me.OpZmiana_DataTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_Data", True))
-            Me.OpZmiana_IlDniTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_IlDni"))
-            Me.OpZmiana_StanLicznikaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_StanLicznika"))
-            Me.OpZmiana_IlKmTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_IlKm"))
+            Me.OpZmiana_IlDniTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_IlDni", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
+            Me.OpZmiana_StanLicznikaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_StanLicznika", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
+            Me.OpZmiana_IlKmTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_IlKm", False, DataSourceUpdateMode.Never)) ' Mono: left empty it would keep the focus; saves write it
             Me.OpZmiana_OpZalozonaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "ZmianyOpony.OpZmiana_OpZalozona"))
         Catch ex As ArgumentException
             Me.BringToFront()
@@ -158,7 +158,7 @@ Public Class frmZmianyOpony
     End Sub
 
     ''' <summary>
-    ''' Finds an earlier change where the removed tyre was fitted at an odometer reading no higher
+    ''' Finds the latest change where the removed tyre was fitted at an odometer reading no higher
     ''' than the current one. Example: 52300 now and 48000 then gives 4300 km. A date 8 days after
     ''' that fitting gives 8 days.
     ''' </summary>
@@ -173,7 +173,8 @@ Public Class frmZmianyOpony
                                           "tblOponaZmiany.OpZmiana_StanLicznika " & _
                                "FROM tblOponaZmiany " & _
                                "WHERE  (((tblOponaZmiany.OpZmiana_StanLicznika)<=?) " & _
-                               "AND ((tblOponaZmiany.OpZmiana_OpZalozona)=?));"
+                               "AND ((tblOponaZmiany.OpZmiana_OpZalozona)=?)) " & _
+                               "ORDER BY tblOponaZmiany.OpZmiana_StanLicznika DESC;"
                 Dim da As New OleDb.OleDbDataAdapter(SQLString, Conn)
                 ' OleDb parameters are positional. The odometer reading must be added before the
                 ' tyre id to match the order of the ? marks.

@@ -154,6 +154,11 @@ Public Class RemindersTyresTests
             Pump()
             Assert.Equal({"1", "1", "2026-11-05", "103342", "211", "9452", "2"}, Rows(ChangeSql & "2")(0).ItemArray.Select(Function(v) CStr(v)))
             Assert.Equal("9452|211", CStr(Rows("select Op_PrzejechaneKm || '|' || Op_IlDniUzytkowania from tblOpony where Op_Id = 1")(0)(0)))
+
+            ' Tyre 1, fitted twice (changes 1 and 3), comes off again: counted from its latest fitting at change 3.
+            TyreChange(f, 1, 1, 2, "2027-04-20", "108500")
+            Assert.Equal({"1", "1", "2027-04-20", "108500", "10", "500", "2"}, Rows(ChangeSql & "4")(0).ItemArray.Select(Function(v) CStr(v)))
+            Assert.Equal("9952|221", CStr(Rows("select Op_PrzejechaneKm || '|' || Op_IlDniUzytkowania from tblOpony where Op_Id = 1")(0)(0)))
             Assert.Single(Messages)
         Finally
             CloseAll()
