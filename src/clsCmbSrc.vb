@@ -171,9 +171,9 @@ Public Class clsCmbSrc
             ' one copy, so it appears only when tblKategorieKosztow holds at least one row.
             SelectStmt = _
             "SELECT TOP 1 0 AS Id, 0 AS [Poziom], 'Brak' AS Nazwa  FROM tblKategorieKosztow " & _
-            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, tblKategorieKosztow.NazwaKategorii AS Nazwa FROM tblKategorieKosztow WHERE (((tblKategorieKosztow.Poziom)=0)); " & _
-            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, [tblKategorieKosztow_1].[NazwaKategorii] & ' : ' & [tblKategorieKosztow].[NazwaKategorii] AS Nazwa FROM tblKategorieKosztow AS tblKategorieKosztow_1 INNER JOIN tblKategorieKosztow ON tblKategorieKosztow_1.IdKatKoszt = tblKategorieKosztow.IdNadKategorii WHERE (((tblKategorieKosztow.Poziom)=1)); " & _
-            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, [tblKategorieKosztow_2].[NazwaKategorii] & ' : ' & [tblKategorieKosztow_1].[NazwaKategorii] & ' : ' & [tblKategorieKosztow].[NazwaKategorii] AS Nazwa FROM tblKategorieKosztow AS tblKategorieKosztow_2 INNER JOIN (tblKategorieKosztow AS tblKategorieKosztow_1 INNER JOIN tblKategorieKosztow ON tblKategorieKosztow_1.IdKatKoszt = tblKategorieKosztow.IdNadKategorii) ON tblKategorieKosztow_2.IdKatKoszt = tblKategorieKosztow_1.IdNadKategorii WHERE (((tblKategorieKosztow.Poziom)=2));  " & _
+            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, tblKategorieKosztow.NazwaKategorii AS Nazwa FROM tblKategorieKosztow WHERE (((tblKategorieKosztow.Poziom)=0)) " & _
+            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, [tblKategorieKosztow_1].[NazwaKategorii] & ' : ' & [tblKategorieKosztow].[NazwaKategorii] AS Nazwa FROM tblKategorieKosztow AS tblKategorieKosztow_1 INNER JOIN tblKategorieKosztow ON tblKategorieKosztow_1.IdKatKoszt = tblKategorieKosztow.IdNadKategorii WHERE (((tblKategorieKosztow.Poziom)=1)) " & _
+            "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, [tblKategorieKosztow_2].[NazwaKategorii] & ' : ' & [tblKategorieKosztow_1].[NazwaKategorii] & ' : ' & [tblKategorieKosztow].[NazwaKategorii] AS Nazwa FROM tblKategorieKosztow AS tblKategorieKosztow_2 INNER JOIN (tblKategorieKosztow AS tblKategorieKosztow_1 INNER JOIN tblKategorieKosztow ON tblKategorieKosztow_1.IdKatKoszt = tblKategorieKosztow.IdNadKategorii) ON tblKategorieKosztow_2.IdKatKoszt = tblKategorieKosztow_1.IdNadKategorii WHERE (((tblKategorieKosztow.Poziom)=2))  " & _
             "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, tblKategorieKosztow_3.NazwaKategorii & ' : ' & tblKategorieKosztow_2.NazwaKategorii & ' : ' & tblKategorieKosztow_1.NazwaKategorii & ' : ' & tblKategorieKosztow.NazwaKategorii AS Nazwa " & _
             "FROM tblKategorieKosztow AS tblKategorieKosztow_3 INNER JOIN (tblKategorieKosztow AS tblKategorieKosztow_2 INNER JOIN (tblKategorieKosztow AS tblKategorieKosztow_1 INNER JOIN tblKategorieKosztow ON tblKategorieKosztow_1.IdKatKoszt = tblKategorieKosztow.IdNadKategorii) ON tblKategorieKosztow_2.IdKatKoszt = tblKategorieKosztow_1.IdNadKategorii) ON tblKategorieKosztow_3.IdKatKoszt = tblKategorieKosztow_2.IdNadKategorii WHERE (((tblKategorieKosztow.Poziom)=3))" & _
             "UNION SELECT tblKategorieKosztow.IdKatKoszt AS Id, tblKategorieKosztow.Poziom, tblKategorieKosztow_4.NazwaKategorii & ' : ' & tblKategorieKosztow_3.NazwaKategorii & ' : ' & tblKategorieKosztow_2.NazwaKategorii & ' : ' & tblKategorieKosztow_1.NazwaKategorii & ' : ' & tblKategorieKosztow.NazwaKategorii AS Nazwa " & _
@@ -273,10 +273,10 @@ Public Class clsCmbSrc
             Dim SelectStmt As String
             If CzyBezNieaktywnych Then
                 SelectStmt = _
-                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE ((tblOpony.Op_PojazdId)=?);"
+                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE (((tblOpony.Op_PojazdId)=?) AND ((tblOpony.Op_Zuzyta)=False));"
             Else
                 SelectStmt = _
-                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE (((tblOpony.Op_PojazdId)=?) AND ((tblOpony.Op_Zuzyta)=False));"
+                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE ((tblOpony.Op_PojazdId)=?);"
             End If
             Dim Cmd As OleDbDataAdapter = New OleDbDataAdapter(SelectStmt, Conect)
             Cmd.SelectCommand.Parameters.AddWithValue("?", If(PojazdId, String.Empty))
@@ -302,7 +302,7 @@ Public Class clsCmbSrc
 
         Try
             Dim SelectStmt As String = _
-                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE ((tblOpony.Op_PojazdId)=?);" & _
+                "SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE ((tblOpony.Op_PojazdId)=?) " & _
                 "UNION SELECT tblOpony.Op_Id AS Id, [Op_Producent] & ' ' & [Op_Model] AS Nazwa FROM tblOpony WHERE (((tblOpony.Op_Id)=?));"
 
             Dim Cmd As OleDbDataAdapter = New OleDbDataAdapter(SelectStmt, Conect)

@@ -1130,7 +1130,8 @@ Public Class clsData
             RoundUD = Math.Truncate(mult * (numD))
             If UorD = True Then
                 ' Adding 5 carries into the kept digit only when the extra digit is 5 or more.
-                RoundUD += 5
+                ' A negative amount carries away from zero too.
+                RoundUD += 5 * Math.Sign(numD)
             End If
             ' Drops the extra digit again, leaving a multiple of 10 that divides back to places
             ' decimals.

@@ -8,7 +8,8 @@ Public Class clsLogFile
     ''' </summary>
     Public Sub ErrHandle(ByVal ex As Exception)
         Dim Txt As String
-        Dim FileName As String = "C:\Err.txt"
+        ' The user's documents folder, which the user may write to (the drive root often not).
+        Dim FileName As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Err.txt"
         Txt = Now() & vbNewLine
         Txt = Txt & ex.Message & vbNewLine
         Txt = Txt & ex.StackTrace & vbNewLine

@@ -116,9 +116,9 @@ Public Class clsTankowanie
         Tank_OdOst_Ilkm = 0
 
         PrzebiegOSt = OStPelneTank(PrzebiegBierzacy, PojazdId, True)
-        ' The fallback runs only when the first lookup gives 0, that is after a logged error or a
-        ' match at reading 0.
-        If PrzebiegOSt = 0 Then PrzebiegOSt = OStPelneTank(PrzebiegBierzacy, PojazdId, False)
+        ' With no earlier full tank (the lookup gives the current reading back) or after a logged
+        ' error (0), the latest refuelling, full or not, is the start.
+        If PrzebiegOSt = 0 Or PrzebiegOSt = PrzebiegBierzacy Then PrzebiegOSt = OStPelneTank(PrzebiegBierzacy, PojazdId, False)
 
 
         ' Strict > leaves out the starting full tank's own fuel, so only fuel added since then is
@@ -132,9 +132,9 @@ Public Class clsTankowanie
             Tank_OdOst_WBrutto = IIf(IsDBNull(FixDS.Tables(0).Rows(0).Item("WBrutto")), 0, FixDS.Tables(0).Rows(0).Item("WBrutto"))
         End If
 
-        ' Here >= includes the starting reading, so the distance covers the whole span, for
-        ' example 12400 - 11800 = 600 km.
-        SQLstr = "SELECT Max([KHead_Przebieg])-Min([KHead_Przebieg]) AS Ilkm FROM tblKoszty_Elem RIGHT JOIN tblKoszty_Head ON tblKoszty_Elem.KElem_KHead_Id = tblKoszty_Head.KHead_Id WHERE (((tblKoszty_Head.KHead_Przebieg)>=" & PrzebiegOSt & " And (tblKoszty_Head.KHead_Przebieg)<=" & PrzebiegBierzacy & ")); "
+        ' Here >= includes the starting reading, so the distance covers the whole span of this
+        ' vehicle's refuellings, for example 12400 - 11800 = 600 km.
+        SQLstr = "SELECT Max([KHead_Przebieg])-Min([KHead_Przebieg]) AS Ilkm FROM tblKoszty_Elem RIGHT JOIN tblKoszty_Head ON tblKoszty_Elem.KElem_KHead_Id = tblKoszty_Head.KHead_Id WHERE (((tblKoszty_Head.KHead_Przebieg)>=" & PrzebiegOSt & " And (tblKoszty_Head.KHead_Przebieg)<=" & PrzebiegBierzacy & ") AND ((tblKoszty_Head.KHead_RodzajKosztu)=1) AND ((tblKoszty_Head.KHead_PojazdId)=" & PojazdId & ")); "
         FixDA_Ilkm = New OleDbDataAdapter(SQLstr, DBcon)
         FixDA_Ilkm.Fill(FixDS_Ilkm, SQLstr)
         Tank_OdOst_Ilkm = IIf(IsDBNull(FixDS_Ilkm.Tables(0).Rows(0).Item("ilKm")), 0, FixDS_Ilkm.Tables(0).Rows(0).Item("ilKm"))

@@ -140,7 +140,7 @@ Public Class frmKoszty
             ' the Tankowanie row are linked through that key.
             ds = clsData.DataModule.GetKosztyHead(id)
 
-            LoadData(False, ds, id)
+            LoadData(False, ds, Me.RodzajKosztu)
 
         End If
 
@@ -802,6 +802,8 @@ Public Class frmKoszty
 
                 cnLocal.Close()
                 cnLocal.Dispose()
+                ' A delete is immediate, so Cancel is blocked.
+                MoznaZamknac = False
 
             End If
 
@@ -821,8 +823,6 @@ Public Class frmKoszty
 
     Private Sub btnUsun_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUsun.Click
         UsunKosztElem()
-        ' A delete is immediate, so Cancel is blocked.
-        MoznaZamknac = False
     End Sub
 
     Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick

@@ -275,7 +275,7 @@ Partial Public Class frmMain
         ' sum of gross values for cost type 1. The label is the abbreviated month name, a dash, a
         ' space and the year. Year and Month are grouped so the rows can be sorted by date rather
         ' than alphabetically by label.
-        Dim sqlc As String = "TRANSFORM Sum(tblKoszty_Head.KHead_WartBrutto) AS Wart " & _
+        Dim sqlc As String = "TRANSFORM Sum(tblKoszty_Elem.KElem_WBrutto) AS Wart " & _
                             "SELECT Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]) AS Okres " & _
                             "FROM tblPojazdy INNER JOIN (tblKoszty_Elem RIGHT JOIN (tblKoszty_Head LEFT JOIN tblTankowanie ON " & _
                             "tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id) ON tblKoszty_Elem.KElem_KHead_Id = tblKoszty_Head.KHead_Id) " & _
@@ -311,10 +311,14 @@ Partial Public Class frmMain
             .Series("Series1").IsVisibleInLegend = True
             .ChartAreas("ChartArea1").Area3DStyle.Enable3D = True
             .Text = "ddd"
-            .Series("Series1").XValueMember = "Okres"
-            ' A PIVOT column exists only when that registration has type-1 costs, so binding needs
-            ' that vehicle to have such costs.
-            .Series("Series1").YValueMembers = "RLA 54PV"
+            ' One series per PIVOT column, that is per registration with type-1 costs: Series1
+            ' takes the first, each further one gets a series of its own.
+            For i As Integer = 1 To dsc.Tables("Czart1").Columns.Count - 1
+                If i > 1 Then .Series.Add(dsc.Tables("Czart1").Columns(i).ColumnName)
+                .Series(i - 1).XValueMember = "Okres"
+                .Series(i - 1).YValueMembers = dsc.Tables("Czart1").Columns(i).ColumnName
+                .Series(i - 1).ChartType = DataVisualization.Charting.SeriesChartType.Bar
+            Next
             .DataSource = dsc.Tables("Czart1")
             ' Positive, negative and zero sections: 1234.6 shows as 1,235 under an English
             ' culture, -50 as (50), and 0 as Zero.

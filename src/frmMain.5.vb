@@ -53,7 +53,7 @@ Partial Public Class frmMain
 					Case 2
 						' A crosstab query makes one column per distinct registration number. The
 						' number of series therefore depends on the data, not on this code.
-						SQL_Data = "TRANSFORM Sum(tblKoszty_Head.KHead_WartBrutto) AS Wart SELECT Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]) AS Okres FROM tblPojazdy INNER JOIN (tblKoszty_Elem INNER JOIN tblKoszty_Head ON tblKoszty_Elem.KElem_KHead_Id=tblKoszty_Head.KHead_Id) ON tblPojazdy.Pojazd_Id=tblKoszty_Head.KHead_PojazdId WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]), Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) ORDER BY Year([KHead_DataKosztu]) DESC, Month([KHead_DataKosztu]) DESC PIVOT tblPojazdy.Pojazd_NrRej;"
+						SQL_Data = "TRANSFORM Sum(tblKoszty_Elem.KElem_WBrutto) AS Wart SELECT Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]) AS Okres FROM tblPojazdy INNER JOIN (tblKoszty_Elem INNER JOIN tblKoszty_Head ON tblKoszty_Elem.KElem_KHead_Id=tblKoszty_Head.KHead_Id) ON tblPojazdy.Pojazd_Id=tblKoszty_Head.KHead_PojazdId WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]), Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) ORDER BY Year([KHead_DataKosztu]) DESC, Month([KHead_DataKosztu]) DESC PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - według pojazdów"
 
 					Case 3
@@ -125,7 +125,7 @@ Partial Public Class frmMain
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - sumarycznie"
 						RodzajLegend = SeriesChartType.Pie
 					Case 2
-						SQL_Data = "SELECT (Format([KHead_DataKosztu],'MMM .YY')) AS Okres, Sum(Round([KHead_WartBrutto],0)) AS Wartość FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt GROUP BY (Format([KHead_DataKosztu],'MMM .YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1);"
+						SQL_Data = "SELECT (Format([KHead_DataKosztu],'MMM .YY')) AS Okres, Sum(Round([KHead_WartBrutto],0)) AS Wartość FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt GROUP BY (Format([KHead_DataKosztu],'MMM .YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) ORDER BY (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1);"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - miesięcznie suma"
 						RodzajLegend = SeriesChartType.Line
 					Case 3

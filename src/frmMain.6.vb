@@ -68,7 +68,7 @@ Partial Public Class frmMain
                             '**************************************************************
                             'Tankowanie => wartość zl na pojazd
                             '**************************************************************
-                            sSQL_Kwerenda = "TRANSFORM Sum(tblKoszty_Head.KHead_WartBrutto) AS Wart" & _
+                            sSQL_Kwerenda = "TRANSFORM Sum(tblKoszty_Elem.KElem_WBrutto) AS Wart" & _
                                 " SELECT Format([KHead_DataKosztu],'mmm') & '- ' & Year([KHead_DataKosztu]) AS Okres" & _
                                 " FROM tblPojazdy INNER JOIN (tblKoszty_Elem INNER JOIN tblKoszty_Head ON tblKoszty_Elem.KElem_KHead_Id=tblKoszty_Head.KHead_Id) ON tblPojazdy.Pojazd_Id=tblKoszty_Head.KHead_PojazdId" & _
                                 " WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1))" & _
@@ -215,7 +215,7 @@ Partial Public Class frmMain
                             '**************************************************************
                             sSQL_Kwerenda = "SELECT (Format([KHead_DataKosztu],'MMM .YY')) AS Okres, Sum(Round([KHead_WartBrutto],0)) AS Wartość" & _
                                 " FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt" & _
-                                " GROUP BY (Format([KHead_DataKosztu],'MMM .YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1);"
+                                " GROUP BY (Format([KHead_DataKosztu],'MMM .YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) ORDER BY (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1);"
                             Me.lblTop.Text = ZaladowanyModul & " - " & ZaladowanyPodModul & " - miesięcznie suma"
                             TypWykresu = DataVisualization.Charting.SeriesChartType.Line
                         Case 3
@@ -375,11 +375,12 @@ Partial Public Class frmMain
                              Point.Empty, rect.Size)
         End Using
         ' (4) save to file
-        ' Mono: libgdiplus opens a file name itself, where MONO_IOMAP does not map "C:\"; a
+        ' Mono: libgdiplus opens a file name itself, where MONO_IOMAP does not map backslashes; a
         ' managed stream is mapped.
         Using fs As IO.Stream = IO.File.Create(fileName)
             bmp.Save(fs, Imaging.ImageFormat.Png)
         End Using
+        bmp.Dispose()
     End Sub
 
     '************************

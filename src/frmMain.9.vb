@@ -107,9 +107,10 @@ Partial Public Class frmMain
     Private Sub Export2PNG()
         Dim sSaveFilePath As String
         ' The file name is the current caption of lblTop, so each view title gets its own file in
-        ' the root of drive C. Exporting the same view twice targets the same path. A "/" in the
-        ' title (l/100km, zł/100km) cannot be in a file name, so it becomes "_".
-        sSaveFilePath = "C:\" & lblTop.Text.Replace("/", "_") & ".png"
+        ' the user's documents folder, which the user may write to (the drive root often not).
+        ' Exporting the same view twice targets the same path. A "/" in the title (l/100km,
+        ' zł/100km) cannot be in a file name, so it becomes "_".
+        sSaveFilePath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\" & lblTop.Text.Replace("/", "_") & ".png"
         ZapiszWykres(Chart1, sSaveFilePath)
         MsgBox("Wykres zapisany w: " & sSaveFilePath)
 

@@ -166,7 +166,7 @@ Public Class frmZmianyOpony
         Dim Conn As OleDb.OleDbConnection = clsData.DataModule.GetConnection
         Dim OponaYDdejmowana As String = OpZmana_OpZdejmowanaComboBox.SelectedValue
         If OponaYDdejmowana <> "" And OpZmiana_DataTextBox.Text <> "" And _
-            OpZmiana_StanLicznikaTextBox.Text <> "" Then
+            IsNumeric(OpZmiana_StanLicznikaTextBox.Text) Then
             Try
                 Dim SQLString As String = "SELECT TOP 1 tblOponaZmiany.OpZmiana_Id, " & _
                                           "tblOponaZmiany.OpZmiana_Data, " & _
@@ -185,6 +185,8 @@ Public Class frmZmianyOpony
                     da.Fill(ds, "PrzebiegOpony")
                 Catch exc As Exception
                     MsgBox(exc.Message)
+                    ' Nothing was read, so the km and days stay as they are.
+                    Exit Sub
                 Finally
                     da.Dispose()
                 End Try

@@ -118,7 +118,6 @@ Public Class frm_Kartoteki_Kategorie
             Case Else
 
         End Select
-        MsgBox(sql)
         Adapter = New OleDbDataAdapter(sql, Connection)
         Adapter.Fill(DsKategoria, sql)
         ' The WHERE clause also checks the level. A parent whose stored level differs from the one

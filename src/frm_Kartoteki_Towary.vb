@@ -65,9 +65,8 @@ Public Class frm_Kartoteki_Towary
         ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
         clsCmbSrc.DataModule = New clsCmbSrc
         With cmbTowar_jm 'Ustawienie obiektow ComboBoxu, dla danej kolumny 
-            ' DBNull becomes 0, which converts to "0", so the empty branch runs only for an empty
-            ' string in the column.
-            Dim lID As String = IIf(IsDBNull(dsTowary.Tables(0).Rows.Item(0).Item("Towar_jm")) = True, 0, dsTowary.Tables(0).Rows.Item(0).Item("Towar_jm"))
+            ' DBNull (a new product) becomes "", so the second unit of the list is the default.
+            Dim lID As String = IIf(IsDBNull(dsTowary.Tables(0).Rows.Item(0).Item("Towar_jm")) = True, "", dsTowary.Tables(0).Rows.Item(0).Item("Towar_jm"))
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Kategoria("Jednostka miary").Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
@@ -180,14 +179,14 @@ Public Class frm_Kartoteki_Towary
     End Sub
 
     Private Sub Towar_VATTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Towar_VATTextBox.Leave
-        If String.IsNullOrEmpty(Towar_VATTextBox.Text) Then Towar_VATTextBox.Text = 0.23
-        ' A rate typed as a percent becomes a fraction, e.g. 23 becomes 0.23. The text is compared
-        ' as a number, so it must be numeric.
+        ' An empty or non-numeric rate becomes the default 0.23.
+        If String.IsNullOrEmpty(Towar_VATTextBox.Text) OrElse Not IsNumeric(Towar_VATTextBox.Text) Then Towar_VATTextBox.Text = 0.23
+        ' A rate typed as a percent becomes a fraction, e.g. 23 becomes 0.23.
         If Towar_VATTextBox.Text > 1 Then Towar_VATTextBox.Text = Towar_VATTextBox.Text / 100
 
-        ' This is checked after the division above, so only entries over 10000 reach it, e.g.
-        ' 15000 becomes 150 and then 1.
-        If Towar_VATTextBox.Text > 100 Then Towar_VATTextBox.Text = 1
+        ' This is checked after the division above, so a rate still over 100%, e.g. 150 (1.5),
+        ' becomes 1.
+        If Towar_VATTextBox.Text > 1 Then Towar_VATTextBox.Text = 1
 
     End Sub
 End Class

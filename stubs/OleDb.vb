@@ -233,6 +233,8 @@ Namespace Global.System.Data.OleDb
                 Dim nxt As Integer = NextTok(toks, i, 1)
                 Dim nt As String = If(nxt < toks.Count, toks(nxt), "")
                 If t = ";" Then
+                    ' Jet takes a ";" only at the end of the statement.
+                    If nxt < toks.Count Then Throw New InvalidOperationException("Characters found after end of SQL statement.")
                     toks(i) = " "
                 ElseIf t.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
                     toks(i) = "last_insert_rowid()"

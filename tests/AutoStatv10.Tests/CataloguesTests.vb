@@ -133,6 +133,10 @@ Public Class CataloguesTests
             EditRow(f, r("Towar_Id"))
             t = AutoStatv1._0.My.Forms.frm_Kartoteki_Towary
             Assert.Equal(2, t.cmbRodzajKosztu.SelectedValue)
+            ' Leaving the VAT box: a non-numeric rate becomes the default.
+            t.Towar_VATTextBox.Text = "abc"
+            GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(t.Towar_VATTextBox, {EventArgs.Empty})
+            Assert.Equal((0.23).ToString(), t.Towar_VATTextBox.Text)
             t.Towar_VATTextBox.Text = (0.08).ToString()
             t.btnOk.PerformClick()
             Pump()
@@ -182,7 +186,7 @@ Public Class CataloguesTests
             Pump()
             Assert.Equal("Opony zimowe", Rows("SELECT NazwaKategorii FROM tblKategorieKosztow WHERE IdKatKoszt=" & r("IdKatKoszt"))(0)(0))
             Node(Node(Node(f.TreeView1.Nodes, "Serwisowanie").Nodes, "Opony").Nodes, "Opony zimowe")
-            Assert.All(Messages, Sub(m) Assert.StartsWith("SELECT", m)) ' each save shows its level query
+            Assert.Empty(Messages)
         Finally
             CloseAll()
         End Try

@@ -238,7 +238,7 @@ Public Class CostsTests
     End Sub
 
     <Fact>
-    Public Sub NewEmptyFileSecondFullTankGivesConsumptionSinceTheFirst()
+    Public Sub NewEmptyFileFullTankGivesConsumptionSinceTheLastFullTankOrElseTheLastFill()
         Dim m As frmMain = StartMain(False)
         Try
             Dim p As DataSet = clsData.DataModule.AddPojazdy()
@@ -250,17 +250,26 @@ Public Class CostsTests
             f.Tables(0).Rows(0)("Kntkt_CzyFirma") = True
             clsData.DataModule.SaveKontakt(f)
 
-            For Each tank In {New With {.Km = "1000", .L = "40", .D = 1}, New With {.Km = "1500", .L = "35", .D = 8}}
+            p = clsData.DataModule.AddPojazdy()
+            p.Tables(0).Rows(0)("Pojazd_NrRej") = "KR 2222"
+            p.Tables(0).Rows(0)("Pojazd_Paliwo_Dom") = 1
+            clsData.DataModule.SavePojazdy(p)
+
+            ' Vehicle 2's first fill is not a full tank: its first full tank counts from that fill.
+            For Each tank In {New With {.P = 1, .Km = "1000", .L = "40", .D = 1, .Pelny = True}, New With {.P = 1, .Km = "1500", .L = "35", .D = 8, .Pelny = True},
+                              New With {.P = 2, .Km = "2000", .L = "40", .D = 2, .Pelny = False}, New With {.P = 2, .Km = "2600", .L = "30", .D = 9, .Pelny = True}}
                 Dim k As frmKoszty = Koszt(m, 1)
-                Naglowek(k, 1, 1, tank.Km, New Date(2026, 12, tank.D))
+                Naglowek(k, tank.P, 1, tank.Km, New Date(2026, 12, tank.D))
                 Pozycja(k, 1, tank.L, "6")
-                DoPelna(k)
+                If tank.Pelny Then DoPelna(k)
                 k.btnOK.PerformClick()
                 Pump()
             Next
             Dim t As DataRow = Jeden("SELECT Tank_OdOst_Ilkm, Tank_SpalaniePaliwo, Tank_SpalanieKoszt FROM tblTankowanie t JOIN tblKoszty_Head h ON h.KHead_Id = t.KHead_Id WHERE h.KHead_Przebieg = 1500")
             Assert.Equal({CObj(500), 7.0, 42.0}, t.ItemArray)
-            Assert.Equal(2, m.ListView1.Items.Count)
+            t = Jeden("SELECT Tank_OdOst_Ilkm, Tank_SpalaniePaliwo, Tank_SpalanieKoszt FROM tblTankowanie t JOIN tblKoszty_Head h ON h.KHead_Id = t.KHead_Id WHERE h.KHead_Przebieg = 2600")
+            Assert.Equal({CObj(600), 5.0, 30.0}, t.ItemArray)
+            Assert.Equal(4, m.ListView1.Items.Count)
             Assert.Empty(Messages)
         Finally
             CloseAll()

@@ -16,7 +16,30 @@ Public Class RemindersTyresTests
     Public Sub RemindersListShowsKmAndDaysLeftFromTheVehiclesCosts()
         Dim f As frmMain = StartMain(True)
         Try
+            ' Vehicle 4 with a single cost (no km-per-day rate yet), and reminders 7 (vehicle 4, at
+            ' 6000 km in 40 days) and 8 (vehicle 1, whose 100000 km have passed, in 200 days).
+            Dim p As DataSet = clsData.DataModule.AddPojazdy()
+            p.Tables(0).Rows(0)("Pojazd_NrRej") = "KR 1111"
+            clsData.DataModule.SavePojazdy(p)
+            Dim k As DataSet = clsData.DataModule.AddKosztyHead()
+            k.Tables(0).Rows(0)("KHead_RodzajKosztu") = 3
+            k.Tables(0).Rows(0)("KHead_PojazdId") = 4
+            k.Tables(0).Rows(0)("KHead_DataKosztu") = Date.Today
+            k.Tables(0).Rows(0)("KHead_Przebieg") = 5000
+            clsData.DataModule.SaveKosztyHead(k)
+            For Each r In {({4, 6000, 40}), ({1, 100000, 200})}
+                Dim d As DataSet = clsData.DataModule.AddPrzypomnienia()
+                d.Tables(0).Rows(0)("Przypomnij_Nazwa") = "Serwis"
+                d.Tables(0).Rows(0)("Przypomnij_IdPojazdu") = r(0)
+                d.Tables(0).Rows(0)("Przypomnij_Przebieg") = r(1)
+                d.Tables(0).Rows(0)("Przypomnij_Data") = Date.Today.AddDays(r(2))
+                clsData.DataModule.SavePrzypomnienia(d)
+            Next
             f.Menu_Przypomnienia.PerformClick()
+            ' 7 is left its 40 days; 8 is due at once and comes first.
+            Assert.Equal({"1000", "40"}, Row(f, "7").Skip(4).Take(2))
+            Assert.Equal({"40", "0"}, Rows("select Pozostalo from tmpPrzypomnienia where Id in (7, 8) order by Id").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            Assert.Equal("8", f.ListView1.Items(0).Text)
             ' Reminder 1 (vehicle 1, due at 105600 km): the highest odometer among vehicle 1's costs is 104244.
             ' Reminder 5 (vehicle 2, due at 208900 km): vehicle 2's highest is 196919.
             For Each c In {({"1", "1356"}), ({"5", "11981"})}
@@ -142,6 +165,21 @@ Public Class RemindersTyresTests
             ' Tyre 2 went on at change 2 (2026-11-05, 103242 km) and comes off now.
             TyreChange(f, 1, 2, 1, "2027-04-10", "108000")
             Assert.Equal({"1", "2", "2027-04-10", "108000", "156", "4758", "1"}, Rows(ChangeSql & "3")(0).ItemArray.Select(Function(v) CStr(v)))
+            ' A worn tyre of vehicle 1 (tyre 4) is not offered for a new change.
+            Dim o As DataSet = clsData.DataModule.AddOpony()
+            o.Tables(0).Rows(0)("Op_PojazdId") = 1
+            o.Tables(0).Rows(0)("Op_Producent") = "Dębica"
+            o.Tables(0).Rows(0)("Op_Zuzyta") = True
+            clsData.DataModule.SaveOpony(o)
+            f.RadioButton1.PerformClick()
+            Pump()
+            z = AutoStatv1._0.My.Forms.frmZmianyOpony
+            z.OpPojazdIdComboBox.SelectedValue = 1
+            For Each c In {z.OpZmana_OpZdejmowanaComboBox, z.OpZmiana_OpZalozonaComboBox}
+                Assert.Equal({1, 2}, CType(c.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Id"))))
+            Next
+            z.btnAnuluj.PerformClick()
+
             Assert.Equal("4758|156", CStr(Rows("select Op_PrzejechaneKm || '|' || Op_IlDniUzytkowania from tblOpony where Op_Id = 2")(0)(0)))
             Assert.Equal({"04/10/2027", "108000", "156", "4758"}, Row(f, "3").Skip(3))
 

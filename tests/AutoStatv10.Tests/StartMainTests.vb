@@ -16,6 +16,18 @@ Public Class StartMainTests
     End Sub
 
     <Fact>
+    Public Sub AHandledErrorIsShownAndLoggedInTheUsersDocuments()
+        NewDataFile(False)
+        If IO.Directory.Exists("C:") Then IO.Directory.Delete("C:", True) ' no writable drive root
+        Dim log As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Err.txt")
+        IO.File.Delete(log)
+        clsLogFile.DataModule = New clsLogFile
+        clsLogFile.DataModule.ErrHandle(New IO.IOException("Próba zapisu"))
+        Assert.Contains("Próba zapisu", IO.File.ReadAllText(log))
+        Assert.Contains("Próba zapisu", Messages(0))
+    End Sub
+
+    <Fact>
     Public Sub AboutOpensAndTheMainWindowClosesOnlyWhenNoOtherWindowIsOpen()
         Dim f As frmMain = StartMain(False)
         Try

@@ -71,9 +71,16 @@ Public Class StatisticsTests
 
     <Fact>
     Public Sub TankowanieChartsMatchTheFuelUps()
-        Sprawdz(StartMain(True), 1,
+        Dim f As frmMain = StartMain(True)
+        ' Fuel-up 2 gets a second item: a cost with two items counts once.
+        Dim e As DataSet = clsData.DataModule.AddKosztyElem()
+        e.Tables(0).Rows(0)("KElem_KHead_Id") = 2
+        e.Tables(0).Rows(0)("KElem_Towar") = 10
+        e.Tables(0).Rows(0)("KElem_WBrutto") = 20
+        clsData.DataModule.SaveKosztyElem(e)
+        Sprawdz(f, 1,
             Oczekiwane("SELECT 'Wart' AS s, date(h.KHead_DataKosztu) AS x, e.KElem_WBrutto AS v" & Tank, Mies, rnd:=True),
-            Oczekiwane("SELECT p.Pojazd_NrRej AS s, date(h.KHead_DataKosztu) AS x, h.KHead_WartBrutto AS v" & Tank.Replace(" WHERE", " JOIN tblPojazdy p ON p.Pojazd_Id = h.KHead_PojazdId WHERE"), Fmt("MMM- yyyy")),
+            Oczekiwane("SELECT p.Pojazd_NrRej AS s, date(h.KHead_DataKosztu) AS x, e.KElem_WBrutto AS v" & Tank.Replace(" WHERE", " JOIN tblPojazdy p ON p.Pojazd_Id = h.KHead_PojazdId WHERE"), Fmt("MMM- yyyy")),
             Oczekiwane("SELECT coalesce(k.Kntkt_NazwaKrotka, 'Brak kierowcy') AS s, date(h.KHead_DataKosztu) AS x, h.KHead_WartBrutto AS v FROM tblKoszty_Head h LEFT JOIN tblKontakty k ON k.Kontakt_Id = h.KHead_Kierowca WHERE h.KHead_RodzajKosztu = 1", Mies, rnd:=True),
             Oczekiwane("SELECT 'Wartość' AS s, w.Towar_Nazwa AS x, e.KElem_WBrutto AS v" & Tank.Replace(" WHERE", " JOIN tblTowary w ON w.Towar_Id = e.KElem_Towar WHERE"), rnd:=True),
             Oczekiwane("SELECT coalesce(c.NazwaKategorii, 'Brak kategorii') AS s, strftime('%Y', h.KHead_DataKosztu) AS x, h.KHead_WartBrutto AS v FROM tblKoszty_Head h LEFT JOIN tblKategorieKosztow c ON c.IdKatKoszt = h.KHead_KategoriaKosztu WHERE h.KHead_RodzajKosztu = 1"),
@@ -96,6 +103,16 @@ Public Class StatisticsTests
             Oczekiwane("SELECT 'Wartość' AS s, c.NazwaKategorii AS x" & Koszty, rnd:=True),
             Oczekiwane("SELECT 'Wartość' AS s, date(h.KHead_DataKosztu) AS x" & Koszty, Fmt("MMM .yy"), rnd:=True),
             Oczekiwane("SELECT c.NazwaKategorii AS s, strftime('%Y', h.KHead_DataKosztu) AS x" & Koszty, rnd:=True))
+        ' Koszty 2 runs month by month.
+        Dim f As frmMain = StartMain(True)
+        Try
+            f.PokazModul("Statystyki", "Koszty")
+            f.RadioButton2.PerformClick()
+            Dim miesiace = Rows("SELECT KHead_DataKosztu FROM tblKoszty_Head ORDER BY KHead_DataKosztu").Cast(Of DataRow).Select(Function(r) Fmt("MMM .yy")(r(0))).Distinct()
+            Assert.Equal(miesiace, CType(f.Chart1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Okres"))))
+        Finally
+            CloseAll()
+        End Try
     End Sub
 
     <Fact>
@@ -127,19 +144,20 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
-    Public Sub ExportWritesTheVisibleChartAsPngEvenWithASlashInTheTitle()
+    Public Sub ExportWritesTheVisibleChartAsPngInTheUsersDocumentsEvenWithASlashInTheTitle()
         Dim f As frmMain = StartMain(True)
         Try
             f.Location = Point.Empty ' the export copies the chart from the screen
             f.PokazModul("Statystyki", "Spalanie")
             Pump(300)
-            Dim plik As String = Path.Combine("C:", f.lblTop.Text.Replace("/", "_") & ".png")
+            Dim dokumenty As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+            Dim plik As String = Path.Combine(dokumenty, f.lblTop.Text.Replace("/", "_") & ".png")
             File.Delete(plik)
             f.btnStat_ExportPNG.PerformClick()
             Using b As New Bitmap(plik)
                 Assert.Equal(f.Chart1.Size, b.Size)
             End Using
-            Assert.Contains("Wykres zapisany w: C:\Statystyki - Spalanie - spalanie ciągłe ilość l_100km.png", Messages.Single())
+            Assert.Contains("Wykres zapisany w: " & dokumenty & "\Statystyki - Spalanie - spalanie ciągłe ilość l_100km.png", Messages.Single())
         Finally
             CloseAll()
         End Try

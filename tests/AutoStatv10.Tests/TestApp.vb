@@ -16,7 +16,6 @@ Public Module TestApp
 
     ''' <summary>A new data file in a temp folder, made current as the start makes it.</summary>
     Public Function NewDataFile(demo As Boolean) As String
-        Directory.CreateDirectory("C:")
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "autostat-" & Guid.NewGuid().ToString("N") & ".stat")
         File.WriteAllBytes(path, If(demo, AutoStatv1._0.My.Resources.Resources.DaneDemo, AutoStatv1._0.My.Resources.Resources.DanePuste))
         Globals.SciazkaBazy = path
