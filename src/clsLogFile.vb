@@ -9,7 +9,7 @@ Public Class clsLogFile
     Public Sub ErrHandle(ByVal ex As Exception)
         Dim Txt As String
         ' The user's documents folder, which the user may write to (the drive root often not).
-        Dim FileName As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Err.txt"
+        Dim FileName As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Err.txt")
         Txt = Now() & vbNewLine
         Txt = Txt & ex.Message & vbNewLine
         Txt = Txt & ex.StackTrace & vbNewLine

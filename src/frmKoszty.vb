@@ -641,10 +641,10 @@ Public Class frmKoszty
     End Sub
 
     Public Sub AktualizujCzasJazdy()
-        ' Driving time is only recalculated for a full-tank fill. When the box is clear, the
-        ' stored hours and minutes are left untouched.
+        ' Driving time is only recalculated for a full-tank fill. When the speed box is clear or
+        ' not a number, the hours and minutes become 0.
         If Tank_CzyDoPelnaCheckBox.Checked Then
-            If Not Me.Tank_KompSredPredkTextBox.Text = "" Then
+            If IsNumeric(Me.Tank_KompSredPredkTextBox.Text) Then
                 If Not Me.Tank_OdOst_IlkmTextBox.Text = "" Then
                     Dim A, B As Integer
                     Dim C As Double

@@ -110,7 +110,7 @@ Partial Public Class frmMain
         ' the user's documents folder, which the user may write to (the drive root often not).
         ' Exporting the same view twice targets the same path. A "/" in the title (l/100km,
         ' zł/100km) cannot be in a file name, so it becomes "_".
-        sSaveFilePath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\" & lblTop.Text.Replace("/", "_") & ".png"
+        sSaveFilePath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), lblTop.Text.Replace("/", "_") & ".png")
         ZapiszWykres(Chart1, sSaveFilePath)
         MsgBox("Wykres zapisany w: " & sSaveFilePath)
 

@@ -157,7 +157,7 @@ Public Class StatisticsTests
             Using b As New Bitmap(plik)
                 Assert.Equal(f.Chart1.Size, b.Size)
             End Using
-            Assert.Contains("Wykres zapisany w: " & dokumenty & "\Statystyki - Spalanie - spalanie ciągłe ilość l_100km.png", Messages.Single())
+            Assert.Contains("Wykres zapisany w: " & Path.Combine(dokumenty, "Statystyki - Spalanie - spalanie ciągłe ilość l_100km.png"), Messages.Single())
         Finally
             CloseAll()
         End Try
