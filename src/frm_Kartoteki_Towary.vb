@@ -180,7 +180,7 @@ Public Class frm_Kartoteki_Towary
 
     Private Sub Towar_VATTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Towar_VATTextBox.Leave
         ' An empty or non-numeric rate becomes the default 0.23.
-        If String.IsNullOrEmpty(Towar_VATTextBox.Text) OrElse Not IsNumeric(Towar_VATTextBox.Text) Then Towar_VATTextBox.Text = 0.23
+        If Not IsNumeric(Towar_VATTextBox.Text) Then Towar_VATTextBox.Text = 0.23
         ' A rate typed as a percent becomes a fraction, e.g. 23 becomes 0.23.
         If Towar_VATTextBox.Text > 1 Then Towar_VATTextBox.Text = Towar_VATTextBox.Text / 100
 
