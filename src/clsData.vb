@@ -293,17 +293,16 @@ Public Class clsData
 
 #Region "Kontakty"
     ''' <summary>
-    ''' Returns how many fill-ups belong to the cost header whose key equals IdTankowania, compared
+    ''' Returns how many fill-ups belong to the cost header whose key equals KHeadId, compared
     ''' with KHead_Id. When there are none, the grouped query returns no row and Rows(0) throws.
     ''' That exception is swallowed, so the result is 0.
     ''' </summary>
-    Function TankowanieCzyIstnieje(IdTankowania As Long) As Integer
+    Function TankowanieCzyIstnieje(KHeadId As Long) As Integer
         ' This goes through the shared instance, so clsData.DataModule must be assigned before
         ' this function is called.
         Dim dbConn As OleDbConnection = clsData.DataModule.GetConnection
-        Dim IloscElem As Integer
         Try
-            Dim strsql As String = "SELECT Count(tblTankowanie.Tank_Id) AS Ilosc FROM tblTankowanie GROUP BY tblTankowanie.KHead_Id HAVING (((tblTankowanie.KHead_Id)=" & IdTankowania & "));"
+            Dim strsql As String = "SELECT Count(tblTankowanie.Tank_Id) AS Ilosc FROM tblTankowanie GROUP BY tblTankowanie.KHead_Id HAVING (((tblTankowanie.KHead_Id)=" & KHeadId & "));"
             Dim dadRes As OleDbDataAdapter = New OleDbDataAdapter(strsql, dbConn)
             Dim dspResults = New DataSet
             Try
@@ -312,8 +311,7 @@ Public Class clsData
                 dadRes.Dispose()
             End Try
             Try
-                IloscElem = CType(dspResults.Tables(0).Rows(0)(0), Integer)
-                Return IloscElem
+                Return CType(dspResults.Tables(0).Rows(0)(0), Integer)
             Catch ex As Exception
 
             End Try
