@@ -116,8 +116,7 @@ Public Class clsData
                 ' changes held no insert.
                 Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                 cmd.ExecuteNonQuery()
-                Dim Id = cmd.ExecuteScalar
-                Return Id
+                Return cmd.ExecuteScalar
             Else
                 ' With no changes only the adapter is disposed, and the function returns 0.
                 dadCat.Dispose()
@@ -200,8 +199,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -278,8 +276,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -461,8 +458,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -538,8 +534,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -615,8 +610,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
 
                 End If
             Finally
@@ -693,8 +687,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -770,8 +763,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -846,8 +838,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -923,8 +914,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -1000,8 +990,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
@@ -1077,8 +1066,7 @@ Public Class clsData
                     ds.AcceptChanges()
                     Dim cmd As New OleDbCommand("SELECT @@IDENTITY", dbConn)
                     cmd.ExecuteNonQuery()
-                    Dim Id = cmd.ExecuteScalar
-                    Return Id
+                    Return cmd.ExecuteScalar
                 End If
             Finally
                 dadCat.Dispose()
