@@ -18,10 +18,7 @@ Public Class clsTankowanie
     ''' and 270 gross over 600 km give 7.5 and 45.
     ''' </summary>
     Public Sub fObliczSpalanie(ByVal PojazdId As Integer, ByVal PrzebiegBierzacy As Long)
-        Dim Spalanie As Double
-
-        Spalanie = WartOdOstTank(PrzebiegBierzacy, PojazdId)
-        If Spalanie > 0 Then
+        If WartOdOstTank(PrzebiegBierzacy, PojazdId) > 0 Then
             ' A zero distance would divide by zero, so both results are shown as 0.
             If Tank_OdOst_Ilkm = 0 Then
                 frmKoszty.Tank_SpalaniePaliwoTextBox.Text = 0
@@ -106,7 +103,6 @@ Public Class clsTankowanie
         Dim FixDA, FixDA_Ilkm As OleDbDataAdapter
         Dim FixDS, FixDS_Ilkm As New DataSet
         Dim PrzebiegOSt As Long
-        Dim Wynik As Double
 
         ' Resetting first means an empty result gives zeros, not totals left from the previous
         ' call.
@@ -140,9 +136,7 @@ Public Class clsTankowanie
         Tank_OdOst_Ilkm = IIf(IsDBNull(FixDS_Ilkm.Tables(0).Rows(0).Item("ilKm")), 0, FixDS_Ilkm.Tables(0).Rows(0).Item("ilKm"))
 
         ' The sum only signals that data was found; the caller checks that it is positive.
-        Wynik = Tank_OdOst_Il + Tank_OdOst_WNetto + Tank_OdOst_WBrutto + Tank_OdOst_Ilkm
-
-        Return Wynik
+        Return Tank_OdOst_Il + Tank_OdOst_WNetto + Tank_OdOst_WBrutto + Tank_OdOst_Ilkm
     End Function
 
     ''' <summary>
