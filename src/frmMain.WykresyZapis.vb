@@ -3,7 +3,6 @@ Imports System.Data
 Imports System.Data.DataTable
 Imports System.Data.OleDb
 Imports AutoStatv1._0.clsData
-Imports AutoStatv1._0.clsFunctions
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
