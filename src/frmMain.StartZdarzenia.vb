@@ -497,7 +497,7 @@ Partial Public Class frmMain
         MalujPanel2(Panel3_Kartoteki, True)
     End Sub
 
-    Private Sub PictureBox_Kartoteki_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3_Kartoteki.MouseLeave
+    Private Sub PictureBox3_Kartoteki_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3_Kartoteki.MouseLeave
         MalujPanel2(Panel3_Kartoteki, False)
     End Sub
 
