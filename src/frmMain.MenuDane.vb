@@ -327,7 +327,7 @@ Partial Public Class frmMain
         Answer = OpenFD.ShowDialog
         ' 2 is DialogResult.Cancel. Any other result takes the dialog's file name as the new data
         ' file.
-        If Answer = 2 Then
+        If Answer = Windows.Forms.DialogResult.Cancel Then
             MsgBox("Nie wybrano pliku z danymi")
         Else
 
