@@ -22,13 +22,11 @@ Partial Public Class frmMain
 		Dim DS As New DataSet
 		Dim I, ColRy As Integer
 		Dim CzyLegenda As Boolean
-		Dim costam As Chart
 		Dim RodzajLegend As SeriesChartType
 		Dim Grubosc3D As Boolean
 
 
 		'Ustawia podstwowy sposób prezentacji wykresu
-		costam = Chart1
 		' These defaults apply to every chart unless the chosen case overrides them.
 		RodzajLegend = SeriesChartType.Column
 		CzyLegenda = True
@@ -187,19 +185,19 @@ Partial Public Class frmMain
 			' stays on screen.
 			Chart1.Series.Clear()
 
-			costam.Dock = DockStyle.Fill
+			Chart1.Dock = DockStyle.Fill
 			' This is set on every call, so 3D from the fuel pie chart never carries over to the
 			' next chart.
-			costam.ChartAreas(0).Area3DStyle.Enable3D = Grubosc3D
+			Chart1.ChartAreas(0).Area3DStyle.Enable3D = Grubosc3D
 
 			' K stays 0 unless a case sets it. In that case every point gets its own X label.
 			If K > 0 Then
-				costam.ChartAreas(0).AxisX.Interval = K
+				Chart1.ChartAreas(0).AxisX.Interval = K
 			Else
-				costam.ChartAreas(0).AxisX.Interval = 1
+				Chart1.ChartAreas(0).AxisX.Interval = 1
 			End If
 
-			costam.DataSource = DS.Tables(0)
+			Chart1.DataSource = DS.Tables(0)
 
 			' Column 0 is the X label (period, fuel or station) and every later column becomes one
 			' series, so this is the last series index. A two-column result gives 0 and one
@@ -209,14 +207,14 @@ Partial Public Class frmMain
 			For I = 0 To ColRy
 				' The series name is the column name, so the legend shows registration numbers,
 				' driver names or years.
-				costam.Series.Add(DS.Tables(0).Columns(I + 1).ColumnName)
+				Chart1.Series.Add(DS.Tables(0).Columns(I + 1).ColumnName)
 				' Every series shares column 0 as its X values.
-				costam.Series(I).XValueMember = DS.Tables(0).Columns(0).ColumnName
-				costam.Series(I).YValueMembers = DS.Tables(0).Columns(I + 1).ColumnName
-				costam.Series(I).IsVisibleInLegend = CzyLegenda
-				costam.Series(I).IsValueShownAsLabel = True
+				Chart1.Series(I).XValueMember = DS.Tables(0).Columns(0).ColumnName
+				Chart1.Series(I).YValueMembers = DS.Tables(0).Columns(I + 1).ColumnName
+				Chart1.Series(I).IsVisibleInLegend = CzyLegenda
+				Chart1.Series(I).IsValueShownAsLabel = True
 
-				costam.Series(I).ChartType = RodzajLegend
+				Chart1.Series(I).ChartType = RodzajLegend
 
 			Next
 
