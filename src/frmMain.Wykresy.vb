@@ -22,13 +22,13 @@ Partial Public Class frmMain
 		Dim DS As New DataSet
 		Dim I, ColRy As Integer
 		Dim CzyLegenda As Boolean
-		Dim RodzajLegend As SeriesChartType
+		Dim TypWykresu As SeriesChartType
 		Dim Grubosc3D As Boolean
 
 
 		'Ustawia podstwowy sposób prezentacji wykresu
 		' These defaults apply to every chart unless the chosen case overrides them.
-		RodzajLegend = SeriesChartType.Column
+		TypWykresu = SeriesChartType.Column
 		CzyLegenda = True
 		Grubosc3D = False
 
@@ -45,7 +45,7 @@ Partial Public Class frmMain
 						' grouped so they can drive ORDER BY. DESC puts the newest month first.
 						SQL_Data = "SELECT Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]) AS Okres, Sum(Round([KElem_WBrutto],0)) AS Wart FROM tblKoszty_Head INNER JOIN tblKoszty_Elem ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id GROUP BY Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]), tblKoszty_Head.KHead_RodzajKosztu, Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) HAVING (((tblKoszty_Head.KHead_RodzajKosztu)=1)) ORDER BY Year([KHead_DataKosztu]) DESC , Month([KHead_DataKosztu]) DESC;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - miesięcznie suma"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 
 
 					Case 2
@@ -63,7 +63,7 @@ Partial Public Class frmMain
 						SQL_Data = "SELECT tblTowary.Towar_Nazwa AS Paliwo, Sum(Round([KElem_WBrutto])) AS Wartość FROM (tblKontakty RIGHT JOIN tblKoszty_Head ON tblKontakty.Kontakt_Id = tblKoszty_Head.KHead_Kierowca) INNER JOIN (tblKoszty_Elem INNER JOIN tblTowary ON tblKoszty_Elem.KElem_Towar = tblTowary.Towar_Id) ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY tblTowary.Towar_Nazwa ORDER BY Sum(Round([KElem_WBrutto])) DESC;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - według paliwa"
 						' This is the only chart drawn as a 3D pie.
-						RodzajLegend = SeriesChartType.Pie
+						TypWykresu = SeriesChartType.Pie
 						Grubosc3D = True
 
 					Case 5
@@ -86,7 +86,7 @@ Partial Public Class frmMain
 						' value per date and vehicle.
 						SQL_Data = "TRANSFORM First(tblTankowanie.Tank_SpalaniePaliwo) AS PierwszyOfTank_SpalaniePaliwo SELECT tblKoszty_Head.KHead_DataKosztu FROM ((tblPojazdy INNER JOIN tblKoszty_Head ON tblPojazdy.Pojazd_Id = tblKoszty_Head.KHead_PojazdId) INNER JOIN tblKoszty_Elem ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id) INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id WHERE (((tblTankowanie.Tank_CzyDoPelna)=True)) GROUP BY tblTankowanie.Tank_CzyDoPelna, tblKoszty_Head.KHead_DataKosztu PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - spalanie ciągłe ilość l/100km"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 						' These series have one point per fill date, so only every 10th X label is
 						' shown.
 						K = 10
@@ -94,7 +94,7 @@ Partial Public Class frmMain
 					Case 2
 						SQL_Data = "TRANSFORM First(tblTankowanie.Tank_SpalanieKoszt) AS PierwszyOfTank_SpalanieKoszt SELECT tblKoszty_Head.KHead_DataKosztu FROM ((tblPojazdy INNER JOIN tblKoszty_Head ON tblPojazdy.Pojazd_Id = tblKoszty_Head.KHead_PojazdId) INNER JOIN tblKoszty_Elem ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id) INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id WHERE (((tblTankowanie.Tank_CzyDoPelna)=True)) GROUP BY tblTankowanie.Tank_CzyDoPelna, tblKoszty_Head.KHead_DataKosztu PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - spalanie ciągłe wartość zł/100km"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 						K = 10
 
 					Case 3
@@ -103,13 +103,13 @@ Partial Public Class frmMain
 						' places.
 						SQL_Data = "TRANSFORM Round(Avg([KElem_Ilosc]/([Tank_OdOst_Ilkm]/100)),2) AS Wyr1 SELECT Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]) AS Okres FROM ((tblPojazdy INNER JOIN tblKoszty_Head ON tblPojazdy.Pojazd_Id = tblKoszty_Head.KHead_PojazdId) INNER JOIN tblKoszty_Elem ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id) INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id WHERE (((tblTankowanie.Tank_CzyDoPelna)=True) AND ((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]), Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) ORDER BY Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - spalanie miesięczne paliwo"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 
 					Case 4
 
 						SQL_Data = "TRANSFORM Round(Avg([KElem_WBrutto]/([Tank_OdOst_Ilkm]/100)),2) AS Wyr1 SELECT Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]) AS Okres FROM ((tblPojazdy INNER JOIN tblKoszty_Head ON tblPojazdy.Pojazd_Id = tblKoszty_Head.KHead_PojazdId) INNER JOIN tblKoszty_Elem ON tblKoszty_Head.KHead_Id = tblKoszty_Elem.KElem_KHead_Id) INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id WHERE (((tblTankowanie.Tank_CzyDoPelna)=True) AND ((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY Format([KHead_DataKosztu],'mmm') & '. ' & Year([KHead_DataKosztu]), Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) ORDER BY Year([KHead_DataKosztu]), Month([KHead_DataKosztu]) PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - spalanie miesięczne wartość"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 
 				End Select
 
@@ -121,15 +121,15 @@ Partial Public Class frmMain
 					Case 1
 						SQL_Data = "SELECT tblKategorieKosztow.NazwaKategorii AS Kotegoria, Sum(Round([KHead_WartBrutto],0)) AS Wartość FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt GROUP BY tblKategorieKosztow.NazwaKategorii;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - sumarycznie"
-						RodzajLegend = SeriesChartType.Pie
+						TypWykresu = SeriesChartType.Pie
 					Case 2
 						SQL_Data = "SELECT (Format([KHead_DataKosztu],'MMM .YY')) AS Okres, Sum(Round([KHead_WartBrutto],0)) AS Wartość FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt GROUP BY (Format([KHead_DataKosztu],'MMM .YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) ORDER BY (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1);"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - miesięcznie suma"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 					Case 3
 						SQL_Data = "TRANSFORM Sum(Round([KHead_WartBrutto],0)) AS Wartość SELECT (Format([KHead_DataKosztu],'YYYY')) AS Okres FROM tblKoszty_Head INNER JOIN tblKategorieKosztow ON tblKoszty_Head.KHead_RodzajKosztu = tblKategorieKosztow.IdKatKoszt GROUP BY (Year([KHead_DataKosztu])*12), (Format([KHead_DataKosztu],'YYYY')) PIVOT tblKategorieKosztow.NazwaKategorii;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - rocznie wg kategorii"
-						RodzajLegend = SeriesChartType.Column
+						TypWykresu = SeriesChartType.Column
 					Case 4
 
 				End Select
@@ -142,7 +142,7 @@ Partial Public Class frmMain
 					Case 1
 						SQL_Data = "TRANSFORM Sum(tblTankowanie.Tank_OdOst_Ilkm) AS SumaOfTank_OdOst_Ilkm SELECT (Format([KHead_DataKosztu],'YYYY')) AS Okres FROM (tblKoszty_Head INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id) INNER JOIN tblPojazdy ON tblKoszty_Head.KHead_PojazdId = tblPojazdy.Pojazd_Id GROUP BY (Format([KHead_DataKosztu],'YYYY')), (Year([KHead_DataKosztu])) ORDER BY (Year([KHead_DataKosztu])) PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - przebiegi roczne"
-						RodzajLegend = SeriesChartType.Column
+						TypWykresu = SeriesChartType.Column
 
 					Case 2
 						' Year*12+Month-1 gives one sortable number per month, for example March
@@ -150,7 +150,7 @@ Partial Public Class frmMain
 						' which the "MMM.YY" text would not.
 						SQL_Data = "TRANSFORM Sum(tblTankowanie.Tank_OdOst_Ilkm) AS SumaOfTank_OdOst_Ilkm SELECT (Format([KHead_DataKosztu],'MMM.YY')) AS Okres FROM (tblKoszty_Head INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id) INNER JOIN tblPojazdy ON tblKoszty_Head.KHead_PojazdId = tblPojazdy.Pojazd_Id GROUP BY (Format([KHead_DataKosztu],'MMM.YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) ORDER BY (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) PIVOT tblPojazdy.Pojazd_NrRej;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - przebiegi miesięczne"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 
 				End Select
 
@@ -162,12 +162,12 @@ Partial Public Class frmMain
 					Case 1
 						SQL_Data = "TRANSFORM Sum(tblTankowanie.Tank_OdOst_Ilkm) AS SumaOfTank_OdOst_Ilkm SELECT (Format([KHead_DataKosztu],'YYYY')) AS Okres FROM (tblKoszty_Head INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id=tblTankowanie.KHead_Id) INNER JOIN tblKontakty ON tblKoszty_Head.KHead_Kierowca=tblKontakty.Kontakt_Id WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY (Format([KHead_DataKosztu],'YYYY')), (Year([KHead_DataKosztu])), tblKoszty_Head.KHead_RodzajKosztu ORDER BY (Year([KHead_DataKosztu])) PIVOT tblKontakty.Kntkt_NazwaKrotka;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - przebiegi roczne"
-						RodzajLegend = SeriesChartType.Column
+						TypWykresu = SeriesChartType.Column
 
 					Case 2
 						SQL_Data = "TRANSFORM Sum(tblTankowanie.Tank_OdOst_Ilkm) AS SumaOfTank_OdOst_Ilkm SELECT (Format([KHead_DataKosztu],'MMM.YY')) AS Okres FROM (tblKoszty_Head INNER JOIN tblTankowanie ON tblKoszty_Head.KHead_Id = tblTankowanie.KHead_Id) INNER JOIN tblKontakty ON tblKoszty_Head.KHead_Kierowca = tblKontakty.Kontakt_Id WHERE (((tblKoszty_Head.KHead_RodzajKosztu)=1)) GROUP BY (Format([KHead_DataKosztu],'MMM.YY')), (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1), tblKoszty_Head.KHead_RodzajKosztu ORDER BY (Year([KHead_DataKosztu])*12+Month([KHead_DataKosztu])-1) PIVOT tblKontakty.Kntkt_NazwaKrotka;"
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - przebiegi miesięczne"
-						RodzajLegend = SeriesChartType.Line
+						TypWykresu = SeriesChartType.Line
 				End Select
 
 
@@ -214,7 +214,7 @@ Partial Public Class frmMain
 				Chart1.Series(I).IsVisibleInLegend = CzyLegenda
 				Chart1.Series(I).IsValueShownAsLabel = True
 
-				Chart1.Series(I).ChartType = RodzajLegend
+				Chart1.Series(I).ChartType = TypWykresu
 
 			Next
 
