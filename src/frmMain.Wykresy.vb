@@ -23,14 +23,14 @@ Partial Public Class frmMain
 		Dim I, ColRy As Integer
 		Dim CzyLegenda As Boolean
 		Dim TypWykresu As SeriesChartType
-		Dim Grubosc3D As Boolean
+		Dim Czy3D As Boolean
 
 
 		'Ustawia podstwowy sposób prezentacji wykresu
 		' These defaults apply to every chart unless the chosen case overrides them.
 		TypWykresu = SeriesChartType.Column
 		CzyLegenda = True
-		Grubosc3D = False
+		Czy3D = False
 
 
 		'Wyświetlania zależnie od wybranego modułu
@@ -64,7 +64,7 @@ Partial Public Class frmMain
 						lblTop.Text = ZaladowanyModul + " - " + ZaladowanyPodModul + " - według paliwa"
 						' This is the only chart drawn as a 3D pie.
 						TypWykresu = SeriesChartType.Pie
-						Grubosc3D = True
+						Czy3D = True
 
 					Case 5
 						' Costs with no category are gathered under "Brak kategorii" for the same
@@ -188,7 +188,7 @@ Partial Public Class frmMain
 			Chart1.Dock = DockStyle.Fill
 			' This is set on every call, so 3D from the fuel pie chart never carries over to the
 			' next chart.
-			Chart1.ChartAreas(0).Area3DStyle.Enable3D = Grubosc3D
+			Chart1.ChartAreas(0).Area3DStyle.Enable3D = Czy3D
 
 			' K stays 0 unless a case sets it. In that case every point gets its own X label.
 			If K > 0 Then
