@@ -23,7 +23,7 @@ Partial Public Class frmMain
         Dim sSQL_Kwerenda As String
         Dim iIloscKolumn_Dane As Integer, iIloscWierszy_Dane As Integer
         Dim bLegenda_Widoczna As Boolean = True
-        Dim bWykresWidoczneWartosciWatrakci As Boolean
+        Dim bWykres3D As Boolean
         Dim iGrupowanie As Integer
 
         '***********************************************************
@@ -42,7 +42,7 @@ Partial Public Class frmMain
             Dim counter As Integer
             TypWykresu = DataVisualization.Charting.SeriesChartType.Column
             bLegenda_Widoczna = True
-            bWykresWidoczneWartosciWatrakci = False
+            bWykres3D = False
 
             Select Case ZaladowanyPodModul
                 Case "Tankowanie"
@@ -99,7 +99,7 @@ Partial Public Class frmMain
                                 " ORDER BY Sum(Round([KElem_WBrutto])) DESC;"
                             Me.lblTop.Text = ZaladowanyModul & " - " & ZaladowanyPodModul & " - według paliwa"
                             TypWykresu = DataVisualization.Charting.SeriesChartType.Pie
-                            bWykresWidoczneWartosciWatrakci = True
+                            bWykres3D = True
 
                         Case 5
                             '**************************************************************
@@ -317,9 +317,9 @@ Partial Public Class frmMain
             'Modyfikacja wykresu
             '***********************************************************
             .Dock = DockStyle.Fill
-            ' 3D is switched on only when bWykresWidoczneWartosciWatrakci is True, which only the
+            ' 3D is switched on only when bWykres3D is True, which only the
             ' fuel-type pie (Tankowanie chart 4) sets.
-            .ChartAreas(0).Area3DStyle.Enable3D = bWykresWidoczneWartosciWatrakci
+            .ChartAreas(0).Area3DStyle.Enable3D = bWykres3D
             ' iGrupowanie starts at 0 and is set only by Spalanie charts 1 and 2, so every other
             ' chart labels every X point.
             If iGrupowanie > 0 Then
