@@ -20,10 +20,10 @@ Public Class frm_Kartoteki_Kontakty
     ''' the flags and bindings set here. Tables(0) must be the Kontakty table and hold at least one
     ''' row, since the defaults below write to Rows(0) while the bindings go through "Kontakty".
     ''' </summary>
-    Public Sub LoadData(ByVal NowyRekord As Boolean, ByVal ds As DataSet, ByVal CzyFima As Boolean, ByVal CzyOsoba As Boolean)
+    Public Sub LoadData(ByVal NowyRekord As Boolean, ByVal ds As DataSet, ByVal CzyFirma As Boolean, ByVal CzyOsoba As Boolean)
         CzyNowyRekord = NowyRekord
         dsKontakty = ds
-        firma = CzyFima
+        firma = CzyFirma
         osoba = CzyOsoba
         Try
             Me.Kontakt_IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "Kontakty.Kontakt_Id"))
@@ -31,7 +31,7 @@ Public Class frm_Kartoteki_Kontakty
             ' A null flag column is filled in before its Checked binding is added, so the binding
             ' never has to turn DBNull into a Boolean. Firma and Osoba take the caller's values;
             ' the other flags default to False.
-            If IsDBNull(ds.Tables(0).Rows(0).Item("Kntkt_CzyFirma")) = True Then ds.Tables(0).Rows(0).Item("Kntkt_CzyFirma") = CzyFima
+            If IsDBNull(ds.Tables(0).Rows(0).Item("Kntkt_CzyFirma")) = True Then ds.Tables(0).Rows(0).Item("Kntkt_CzyFirma") = CzyFirma
             Me.Kntkt_CzyFirmaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", ds, "Kontakty.Kntkt_CzyFirma"))
             If IsDBNull(ds.Tables(0).Rows(0).Item("Kntkt_CzyOsoba")) = True Then ds.Tables(0).Rows(0).Item("Kntkt_CzyOsoba") = CzyOsoba
             Me.Kntkt_CzyOsobaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", ds, "Kontakty.Kntkt_CzyOsoba"))
@@ -98,20 +98,20 @@ Public Class frm_Kartoteki_Kontakty
     End Sub
     Public Sub FillComboBoxes()
         ' Mono: SelectedValue selects only a value of the list's own type (Int32), hence CInt below.
-        Dim CustID As String
+        Dim WalutaId As String
         clsCmbSrc.DataModule = New clsCmbSrc
         With Me.cmbWaluta
             ' Read before DataSource is set, because assigning the list changes the selection and
             ' the SelectedValue binding can write that back to the row.
-            CustID = Me.Kntkt_WalutaTextBox.Text
+            WalutaId = Me.Kntkt_WalutaTextBox.Text
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Waluty().Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If CustID = "" Then
+            If WalutaId = "" Then
                 ' 0 is the "no currency" value that btnOK_Click refuses to save.
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(CustID)
+                .SelectedValue = CInt(WalutaId)
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
