@@ -12,15 +12,15 @@ Public Class frm_Kartoteki_Kategorie
     End Property
 
     Private CzyNowyRekord As Boolean
-    Private DdsKat As DataSet
+    Private dsKat As DataSet
     Private IdKategorii As Long
     Private Poziom As Integer
     ''' <summary>
-    ''' This must be called before the form loads, because Load reads DdsKat in FillComboBoxes.
+    ''' This must be called before the form loads, because Load reads dsKat in FillComboBoxes.
     ''' </summary>
     Public Sub LoadData(ByVal NowyRekord As Boolean, ByVal ds As DataSet, ByVal IdKat As Long, ByVal PoziomKat As Integer)
         CzyNowyRekord = NowyRekord
-        DdsKat = ds
+        dsKat = ds
         IdKategorii = IdKat
         Poziom = PoziomKat
         Try
@@ -36,7 +36,7 @@ Public Class frm_Kartoteki_Kategorie
         Catch ae As ArgumentException
             ' Binding is given an ArgumentException when a second binding targets the same
             ' property, that is, when LoadData runs twice on one instance.
-            MsgBox("Zamknij otwarte okno aby otworzyć nowe", 64)
+            MsgBox("Zamknij otwarte okno aby otworzyć nowe", MsgBoxStyle.Information)
         Catch ex As Exception
             clsLogFile.DataModule = New clsLogFile
             clsLogFile.DataModule.ErrHandle(ex)
@@ -67,7 +67,7 @@ Public Class frm_Kartoteki_Kategorie
         With IdNadKategoriiComboBox
             ' Only the first row of table 0 is read, so the dataset must hold at least one row. A
             ' null parent maps to 0.
-            Dim strIdNadKategorii As String = CStr(IIf(IsDBNull(DdsKat.Tables(0).Rows(0).Item("IdNadKategorii")), 0, DdsKat.Tables(0).Rows(0).Item("IdNadKategorii")))
+            Dim strIdNadKategorii As String = CStr(IIf(IsDBNull(dsKat.Tables(0).Rows(0).Item("IdNadKategorii")), 0, dsKat.Tables(0).Rows(0).Item("IdNadKategorii")))
             .DataSource = clsCmbSrc.DataModule.cmbSrc_KategorieKosztow.Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
@@ -160,9 +160,9 @@ Public Class frm_Kartoteki_Kategorie
         ' This must run after SzukajPoziom0. Only then does the Poziom0Id just written to the
         ' bound text box reach the row before SaveKategorie.
         ' Mono: EndCurrentEdit does not pull the controls' values.
-        ZapiszPowiazania(Me.BindingContext(DdsKat, "Kategorie"))
-        Me.BindingContext(DdsKat, "Kategorie").EndCurrentEdit()
-        clsData.DataModule.SaveKategorie(DdsKat)
+        ZapiszPowiazania(Me.BindingContext(dsKat, "Kategorie"))
+        Me.BindingContext(dsKat, "Kategorie").EndCurrentEdit()
+        clsData.DataModule.SaveKategorie(dsKat)
         Me.Close()
         Me.Dispose()
     End Sub
