@@ -81,22 +81,22 @@ Public Class frm_Kartoteki_PojazdyDok
         End With
     End Sub
     Private Sub PokazKalendarz(ByVal ctl As TextBox)
-        Dim driver As New frmCalendar_Picker
-        driver.StartPosition = FormStartPosition.Manual
-        driver.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+        Dim frmCal As New frmCalendar_Picker
+        frmCal.StartPosition = FormStartPosition.Manual
+        frmCal.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         ' Control coordinates are form-relative, so the picker opens just below the text box.
-        driver.Location = Me.PointToScreen(New Point(ctl.Location.X, ctl.Location.Y + ctl.Height))
-        driver.frmInit(ctl)
-        driver.Show()
+        frmCal.Location = Me.PointToScreen(New Point(ctl.Location.X, ctl.Location.Y + ctl.Height))
+        frmCal.frmInit(ctl)
+        frmCal.Show()
     End Sub
-    Private Sub frm_Kartoteki_Towary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_Kartoteki_PojazdyDok_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillComboBoxes()
         frmInit()
     End Sub
     ''' <summary>
     ''' Runs on both save and cancel, so the vehicle's document list is always refreshed.
     ''' </summary>
-    Private Sub frm_Kartoteki_Towary_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frm_Kartoteki_PojazdyDok_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             frm_Kartoteki_Pojazdy.LVDokumenty()
         Catch MyException As Exception
