@@ -223,7 +223,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
                 .View = View.Details
                 .GridLines = True
 
-                strTmp_PojazdId = Pojazd_IdTextBox.Text.ToString 'zapamiętanie id pojazdu
+                strTmp_PojazdId = Pojazd_IdTextBox.Text 'zapamiętanie id pojazdu
                 ' OleDb matches ? placeholders by position, not by name, so the name given in
                 ' AddWithValue has no effect. Parameter order must follow the placeholders.
                 sqlExpr = "SELECT tblPojazdyDok.DokId, tblGrupy.Kmb_Nazwa, tblPojazdyDok.DokSeriaNr, tblPojazdyDok.DokDataWyd, tblPojazdyDok.DokDataWazn, tblPojazdyDok.DokPojazdId FROM tblPojazdyDok LEFT JOIN tblGrupy ON tblPojazdyDok.DokRodzaj = tblGrupy.Kmb_Id WHERE (((tblPojazdyDok.DokPojazdId)=?));"

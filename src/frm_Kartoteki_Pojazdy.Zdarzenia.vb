@@ -29,7 +29,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             oListView.View = View.Details
             oListView.GridLines = True
 
-            PojId = Pojazd_IdTextBox.Text.ToString
+            PojId = Pojazd_IdTextBox.Text
             ' The single ? is positional in OLE DB. Rows come newest expiry first.
             sql = "SELECT tblPolisy.Polisa_Id, tblKontakty.Kntkt_NazwaKrotka AS Ubezpoeczyciel, tblKontakty_1.Kntkt_NazwaKrotka AS Agent, tblPolisy.Polisa_WaznaOd, tblPolisy.Polisa_WaznaDo, tblPolisy.Polisa_OC_Stawka, tblPolisy.Polisa_AC_Stawka, tblPolisy.Polisa_NNW_Stawka FROM (tblPolisy LEFT JOIN tblKontakty ON tblPolisy.Polisa_Ubezpieczyciel = tblKontakty.Kontakt_Id) LEFT JOIN tblKontakty AS tblKontakty_1 ON tblPolisy.Polisa_Agent = tblKontakty_1.Kontakt_Id WHERE (((tblPolisy.Pojazd_Id)=?))" & "ORDER BY tblPolisy.Polisa_WaznaDo DESC;"
 
@@ -315,15 +315,12 @@ Partial Public Class frm_Kartoteki_Pojazdy
             Dim sql As String
             Dim cnn As OleDbConnection
             Dim cmd As OleDbCommand
-            Dim x As Integer
-            Dim strMessage As String
 
             ' This is read before the confirmation so that an empty selection shows the prompt
             ' without asking.
             dokId = ListView1.SelectedItems(0).Text
 
-            strMessage = "Czy napewno chcesz usnąć wybrany wpis?"
-            If MsgBox(strMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            If MsgBox("Czy napewno chcesz usnąć wybrany wpis?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 cnn = clsData.DataModule.GetConnection
                 cnn.Open()
 
@@ -331,7 +328,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
 
                 cmd = New OleDbCommand(sql, cnn)
                 cmd.Parameters.AddWithValue("?", CInt(dokId))
-                x = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
 
                 ' The connection is closed before the list is rebuilt.
                 cnn.Close()
@@ -359,15 +356,12 @@ Partial Public Class frm_Kartoteki_Pojazdy
             Dim sql As String
             Dim cnn As OleDbConnection
             Dim cmd As OleDbCommand
-            Dim x As Integer
-            Dim strMessage As String
 
             ' An empty selection is caught as ArgumentOutOfRangeException before the user is
             ' asked.
             polId = ListView2.SelectedItems(0).Text
 
-            strMessage = "Czy napewno chcesz usnąć wybrany wpis?"
-            If MsgBox(strMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            If MsgBox("Czy napewno chcesz usnąć wybrany wpis?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 cnn = clsData.DataModule.GetConnection
                 cnn.Open()
 
@@ -375,7 +369,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
 
                 cmd = New OleDbCommand(sql, cnn)
                 cmd.Parameters.AddWithValue("?", CInt(polId))
-                x = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
 
                 cnn.Close()
                 cnn.Dispose()
