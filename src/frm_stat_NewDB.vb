@@ -223,7 +223,6 @@ Public Class frm_stat_NewDB
         End If
         If FolderBrowser.ShowDialog = Windows.Forms.DialogResult.OK Then
             txtPath.Text = FolderBrowser.SelectedPath
-            Dim folder As Environment.SpecialFolder = FolderBrowser.RootFolder
         End If
     End Sub
 
