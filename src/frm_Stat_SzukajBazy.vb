@@ -45,10 +45,10 @@ Public Class frm_Stat_SzukajBazy
         OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         OpenFD.Title = "Wybierz plik z danymi"
         OpenFD.Filter = "Plik danych AutoStat|*.stat|Wszystkie pliki|*.*"
-        Dim PodajNazwe As String, D1 As Integer
+        Dim PodajNazwe As String, Wynik As Integer
         PodajNazwe = OpenFD.FileName
-        D1 = OpenFD.ShowDialog
-        If D1 = Windows.Forms.DialogResult.Cancel Then
+        Wynik = OpenFD.ShowDialog
+        If Wynik = Windows.Forms.DialogResult.Cancel Then
             MsgBox("Nie wybrano pliku z danymi")
             Exit Sub
         Else
