@@ -20,7 +20,7 @@ Partial Public Class frm_Kartoteki_Pojazdy
             Dim sql As String
             Dim strID As String
             Dim oListView As Object
-            Dim cname As String
+            Dim strWartosc As String
 
             ' Clear removes the columns as well as the items, so the columns are added again on
             ' every refresh.
@@ -60,11 +60,11 @@ Partial Public Class frm_Kartoteki_Pojazdy
                             ' NULL fields, such as a policy with no agent after the LEFT JOIN,
                             ' show as empty text.
                             If Not (IsDBNull(dsPolisy.Tables(0).Rows(i).Item(dc(j).ColumnName))) Then
-                                cname = dsPolisy.Tables(0).Rows(i).Item(dc(j).ColumnName)
+                                strWartosc = dsPolisy.Tables(0).Rows(i).Item(dc(j).ColumnName)
                             Else
-                                cname = ""
+                                strWartosc = ""
                             End If
-                            .SubItems.Add(cname)
+                            .SubItems.Add(strWartosc)
                             .ImageIndex = 0
                         Next
                     End With
