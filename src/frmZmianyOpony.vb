@@ -1,7 +1,7 @@
 Public Class frmZmianyOpony
 
     Private CzyNowyRekord As Boolean
-    Private dsZminayOpony As DataSet
+    Private dsZmianyOpony As DataSet
 
     Private PoprzedniPrzebieg As Long
     Private PoprzedniaData As Date
@@ -14,20 +14,20 @@ Public Class frmZmianyOpony
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
             Const CS_NOCLOSE As Integer = &H200
-            Dim strParam As CreateParams = MyBase.CreateParams
-            strParam.ClassStyle = strParam.ClassStyle Or CS_NOCLOSE
-            Return strParam
+            Dim cp As CreateParams = MyBase.CreateParams
+            cp.ClassStyle = cp.ClassStyle Or CS_NOCLOSE
+            Return cp
         End Get
     End Property
 
     ''' <summary>
-    ''' Must run before the form is shown, because Load calls frmInit, which reads dsZminayOpony.
+    ''' Must run before the form is shown, because Load calls frmInit, which reads dsZmianyOpony.
     ''' The ZmianyOpony table needs at least one row, since Rows(0) is read everywhere.
     ''' </summary>
     Public Sub LoadData(ByVal NowyRekord As Boolean, _
                         ByVal ds As DataSet)
         CzyNowyRekord = NowyRekord
-        dsZminayOpony = ds
+        dsZmianyOpony = ds
         Try
             Me.OpZmiana_IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", ds, "ZmianyOpony.OpZmiana_Id"))
             Me.OpPojazdIdComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", ds, "ZmianyOpony.OpPojazdId"))
@@ -59,18 +59,18 @@ Public Class frmZmianyOpony
     End Sub
 
     Public Sub FillComboBoxes()
-        Dim PoprwejszaWartosc As String
+        Dim PoprzedniaWartosc As String
         clsCmbSrc.DataModule = New clsCmbSrc
         With OpPojazdIdComboBox
             ' A DBNull id is mapped to 0, so a new row starts with SelectedValue 0.
-            PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpPojazdId")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpPojazdId"))
+            PoprzedniaWartosc = IIf(IsDBNull(dsZmianyOpony.Tables(0).Rows(0).Item("OpPojazdId")) = True, 0, dsZmianyOpony.Tables(0).Rows(0).Item("OpPojazdId"))
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Pojazdy(CzyNowyRekord).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If PoprwejszaWartosc = "" Then
+            If PoprzedniaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
+                .SelectedValue = CInt(PoprzedniaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -79,7 +79,7 @@ Public Class frmZmianyOpony
     End Sub
 
     Public Sub FillComboboxesOpony()
-        Dim PoprwejszaWartosc As String
+        Dim PoprzedniaWartosc As String
         clsCmbSrc.DataModule = New clsCmbSrc
 
         ' The tyre lists depend on the vehicle. "0" is passed when none is selected.
@@ -87,30 +87,30 @@ Public Class frmZmianyOpony
         If OpPojazdId = "" Then OpPojazdId = "0"
 
         With OpZmana_OpZdejmowanaComboBox
-            PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana"))
+            PoprzedniaWartosc = IIf(IsDBNull(dsZmianyOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana")) = True, 0, dsZmianyOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana"))
             ' Each tyre combo gets its DataSource from its own call. Two combos on one DataTable
             ' instance share a CurrencyManager and would always show the same tyre.
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Opony(CzyNowyRekord, OpPojazdId).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If PoprwejszaWartosc = "" Then
+            If PoprzedniaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
+                .SelectedValue = CInt(PoprzedniaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
         End With
         With OpZmiana_OpZalozonaComboBox
-            PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona"))
+            PoprzedniaWartosc = IIf(IsDBNull(dsZmianyOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona")) = True, 0, dsZmianyOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona"))
             .DataSource = clsCmbSrc.DataModule.cmbSrc_Opony(CzyNowyRekord, OpPojazdId).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If PoprwejszaWartosc = "" Then
+            If PoprzedniaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
+                .SelectedValue = CInt(PoprzedniaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
@@ -120,7 +120,7 @@ Public Class frmZmianyOpony
     End Sub
 
     Public Sub FillComboboxesOponyEdit()
-        Dim PoprwejszaWartosc As String
+        Dim PoprzedniaWartosc As String
         clsCmbSrc.DataModule = New clsCmbSrc
 
         ' In edit mode the lists are built for the chosen vehicle and the current tyre, so the
@@ -128,28 +128,28 @@ Public Class frmZmianyOpony
         Dim OpPojazdId As String = OpPojazdIdComboBox.SelectedValue
 
         With OpZmana_OpZdejmowanaComboBox
-            PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana"))
-            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprwejszaWartosc).Tables(0)
+            PoprzedniaWartosc = IIf(IsDBNull(dsZmianyOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana")) = True, 0, dsZmianyOpony.Tables(0).Rows(0).Item("OpZmana_OpZdejmowana"))
+            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprzedniaWartosc).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If PoprwejszaWartosc = "" Then
+            If PoprzedniaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
+                .SelectedValue = CInt(PoprzedniaWartosc) ' Mono: the list's Id is an Integer.
             End If
 
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
         End With
         With OpZmiana_OpZalozonaComboBox
-            PoprwejszaWartosc = IIf(IsDBNull(dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona")) = True, 0, dsZminayOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona"))
-            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprwejszaWartosc).Tables(0)
+            PoprzedniaWartosc = IIf(IsDBNull(dsZmianyOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona")) = True, 0, dsZmianyOpony.Tables(0).Rows(0).Item("OpZmiana_OpZalozona"))
+            .DataSource = clsCmbSrc.DataModule.cmbSrc_OponyEdit(OpPojazdId, PoprzedniaWartosc).Tables(0)
             .ValueMember = "Id"
             .DisplayMember = "Nazwa"
-            If PoprwejszaWartosc = "" Then
+            If PoprzedniaWartosc = "" Then
                 .SelectedValue = 0
             Else
-                .SelectedValue = CInt(PoprwejszaWartosc) ' Mono: the list's Id is an Integer.
+                .SelectedValue = CInt(PoprzedniaWartosc) ' Mono: the list's Id is an Integer.
             End If
             .AutoCompleteMode = AutoCompleteMode.Suggest
             .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -164,8 +164,8 @@ Public Class frmZmianyOpony
     ''' </summary>
     Private Sub PrzebiegOponyOdOstZamiany()
         Dim Conn As OleDb.OleDbConnection = clsData.DataModule.GetConnection
-        Dim OponaYDdejmowana As String = OpZmana_OpZdejmowanaComboBox.SelectedValue
-        If OponaYDdejmowana <> "" And OpZmiana_DataTextBox.Text <> "" And _
+        Dim OponaZdejmowana As String = OpZmana_OpZdejmowanaComboBox.SelectedValue
+        If OponaZdejmowana <> "" And OpZmiana_DataTextBox.Text <> "" And _
             IsNumeric(OpZmiana_StanLicznikaTextBox.Text) Then
             Try
                 Dim SQLString As String = "SELECT TOP 1 tblOponaZmiany.OpZmiana_Id, " & _
@@ -179,7 +179,7 @@ Public Class frmZmianyOpony
                 ' OleDb parameters are positional. The odometer reading must be added before the
                 ' tyre id to match the order of the ? marks.
                 da.SelectCommand.Parameters.AddWithValue("?", Me.OpZmiana_StanLicznikaTextBox.Text)
-                da.SelectCommand.Parameters.AddWithValue("?", OponaYDdejmowana)
+                da.SelectCommand.Parameters.AddWithValue("?", OponaZdejmowana)
                 Dim ds As New DataSet
                 Try
                     da.Fill(ds, "PrzebiegOpony")
@@ -211,11 +211,11 @@ Public Class frmZmianyOpony
 
     Private Sub AktualizujPrzebiegOpony()
         Dim Conn As OleDb.OleDbConnection = clsData.DataModule.GetConnection
-        Dim OponaYDdejmowana As String = OpZmana_OpZdejmowanaComboBox.SelectedValue
+        Dim OponaZdejmowana As String = OpZmana_OpZdejmowanaComboBox.SelectedValue
         ' ExecuteNonQuery needs an open connection, unlike Fill.
         Conn.Open()
         Try
-            If OponaYDdejmowana <> "" And OpZmiana_DataTextBox.Text <> "" And _
+            If OponaZdejmowana <> "" And OpZmiana_DataTextBox.Text <> "" And _
             OpZmiana_StanLicznikaTextBox.Text <> "" Then
                 Dim SQLstring_Sel_Oponas As String
                 ' Totals every stored change where this tyre was taken off. The results are
@@ -227,7 +227,7 @@ Public Class frmZmianyOpony
                                        "GROUP BY tblOponaZmiany.OpZmana_OpZdejmowana " & _
                                        "HAVING (((tblOponaZmiany.OpZmana_OpZdejmowana)=?));"
                 Dim da As New OleDb.OleDbDataAdapter(SQLstring_Sel_Oponas, Conn)
-                da.SelectCommand.Parameters.AddWithValue("?", OponaYDdejmowana)
+                da.SelectCommand.Parameters.AddWithValue("?", OponaZdejmowana)
                 Dim ds As DataSet = New DataSet
                 da.Fill(ds, "OponyPrzebieg")
                 da.Dispose()
@@ -283,9 +283,9 @@ Public Class frmZmianyOpony
             PrzebiegOponyOdOstZamiany()
             ' Mono: EndCurrentEdit does not pull the control values (the km and days above are set
             ' by code).
-            ZapiszPowiazania(Me.BindingContext(dsZminayOpony, "ZmianyOpony"))
-            Me.BindingContext(dsZminayOpony, "ZmianyOpony").EndCurrentEdit()
-            clsData.DataModule.SaveZmianyOpony(dsZminayOpony)
+            ZapiszPowiazania(Me.BindingContext(dsZmianyOpony, "ZmianyOpony"))
+            Me.BindingContext(dsZmianyOpony, "ZmianyOpony").EndCurrentEdit()
+            clsData.DataModule.SaveZmianyOpony(dsZmianyOpony)
             AktualizujPrzebiegOpony()
             Me.Close()
             Me.Dispose()
