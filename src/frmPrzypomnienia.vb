@@ -7,9 +7,9 @@ Public Class frmPrzypomnienia
 
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
-            Const CS_SHOWDISABLE As Integer = &H200
+            Const CS_NOCLOSE As Integer = &H200
             Dim ret As CreateParams = MyBase.CreateParams
-            ret.ClassStyle = ret.ClassStyle Or CS_SHOWDISABLE
+            ret.ClassStyle = ret.ClassStyle Or CS_NOCLOSE
             Return ret
         End Get
     End Property
