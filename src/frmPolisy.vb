@@ -147,12 +147,12 @@ Public Class frmPolisy
         End With
     End Sub
 
-    Private Sub frm_Kartoteki_Towary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPolisy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillComboBoxes()
         frmInit()
     End Sub
 
-    Private Sub frm_Kartoteki_Towary_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmPolisy_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' This refresh runs on every close, both after saving and after cancelling.
             My.Forms.frm_Kartoteki_Pojazdy.LVPolisy()
