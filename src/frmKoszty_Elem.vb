@@ -126,7 +126,7 @@ Public Class frmKoszty_Elem
     End Sub
 
 
-    Private Sub fmKoszty_Szczeg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmKoszty_Elem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' LoadData must run before the form loads, because FillComboBoxes reads txtTowar, which
         ' only gets its value from the binding.
         frmInit()
@@ -247,7 +247,7 @@ Public Class frmKoszty_Elem
                 Oblicz_WartNetto()
             End If
 
-        Catch exoief As System.InvalidCastException
+        Catch ex As System.InvalidCastException
             txtVAT.Text = 0
         Catch ex As Exception
             clsLogFile.DataModule = New clsLogFile
