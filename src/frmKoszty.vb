@@ -441,8 +441,8 @@ Public Class frmKoszty
                     maxY = dsLocal.Tables(0).Rows.Count - 1
 
                     For minY = minY To maxY
-                        tmpVal = dsLocal.Tables(0).Rows(minY).Item(0)
-                        lstLI = ListView1.Items.Add(tmpVal)
+                        tmpId = dsLocal.Tables(0).Rows(minY).Item(0)
+                        lstLI = ListView1.Items.Add(tmpId)
                         With lstLI
                             ' Column 0 is already the item Text, so subitems start at column 1. A
                             ' DBNull value becomes an empty cell.
@@ -450,11 +450,11 @@ Public Class frmKoszty
                             maxX = dsLocal.Tables(0).Columns.Count - 1
                             For minX = minX To maxX
                                 If Not IsDBNull(dsLocal.Tables(0).Rows(minY).Item(colLocal(minX).ColumnName)) Then
-                                    tmpId = dsLocal.Tables(0).Rows(minY).Item(colLocal(minX).ColumnName)
+                                    tmpVal = dsLocal.Tables(0).Rows(minY).Item(colLocal(minX).ColumnName)
                                 Else
-                                    tmpId = ""
+                                    tmpVal = ""
                                 End If
-                                .SubItems.Add(tmpId)
+                                .SubItems.Add(tmpVal)
                                 .ImageIndex = 0
                             Next
 
