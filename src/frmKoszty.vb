@@ -646,20 +646,20 @@ Public Class frmKoszty
         If Tank_CzyDoPelnaCheckBox.Checked Then
             If IsNumeric(Me.Tank_KompSredPredkTextBox.Text) Then
                 If Not Me.Tank_OdOst_IlkmTextBox.Text = "" Then
-                    Dim A, B As Integer
-                    Dim C As Double
+                    Dim Godziny, Minuty As Integer
+                    Dim Czas As Double
 
                     ' Hours of driving are distance divided by average speed. For example, 250 km
-                    ' at 60 km/h gives C = 4.1667, so A = 4 hours and B = 0.1667 * 60 = 10
+                    ' at 60 km/h gives Czas = 4.1667, so Godziny = 4 and Minuty = 0.1667 * 60 = 10
                     ' minutes.
-                    C = CDbl(Me.Tank_OdOst_IlkmTextBox.Text) / CDbl(Me.Tank_KompSredPredkTextBox.Text)
+                    Czas = CDbl(Me.Tank_OdOst_IlkmTextBox.Text) / CDbl(Me.Tank_KompSredPredkTextBox.Text)
                     ' Fix truncates toward zero, so the hours are always whole and the fraction
                     ' goes to the minutes.
-                    A = Fix(C)
-                    B = CInt(clsData.DataModule.RoundUD((C - A) * 60, 0, True))
+                    Godziny = Fix(Czas)
+                    Minuty = CInt(clsData.DataModule.RoundUD((Czas - Godziny) * 60, 0, True))
 
-                    Me.Tank_KompCzasJazdyGodzTextBox.Text = A
-                    Me.Tank_KompCzasJazdyMinTextBox.Text = B
+                    Me.Tank_KompCzasJazdyGodzTextBox.Text = Godziny
+                    Me.Tank_KompCzasJazdyMinTextBox.Text = Minuty
 
                     LblStatOdswierz()
                 Else
