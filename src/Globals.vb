@@ -3,7 +3,7 @@ Module Globals
     ''' <summary>
     ''' Application-wide value that starts as Nothing until something assigns it.
     ''' </summary>
-    Public Property SciazkaBazy As String
+    Public Property SciezkaBazy As String
 
     ''' <summary>
     ''' Mono: EndCurrentEdit does not pull values from the controls, so a value set by code on a

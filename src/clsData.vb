@@ -9,7 +9,7 @@ Public Class clsData
     Public Shared DataModule As clsData
 
     ''' <summary>
-    ''' Returns an unopened connection to the Jet database file named by Globals.SciazkaBazy. When
+    ''' Returns an unopened connection to the Jet database file named by Globals.SciezkaBazy. When
     ''' the file is missing it shows a message, closes frmMain and returns Nothing. Any exception is
     ''' logged and also gives Nothing.
     ''' </summary>
@@ -17,7 +17,7 @@ Public Class clsData
         Try
             Dim strConn As String
             Dim strDB As String
-            strDB = Globals.SciazkaBazy
+            strDB = Globals.SciezkaBazy
             strConn = "Provider=Microsoft.Jet.OLEDB.4.0; " & "Data Source=" & strDB
             If File.Exists(strDB) Then
                 Dim dbConn As New System.Data.OleDb.OleDbConnection(strConn)

@@ -59,7 +59,7 @@ Partial Class frmKoszty
         Me.btnKontrahent = New wyDay.Controls.SplitButton()
         Me.MenuKontrahent = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.DodajKontrahentaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EdytujKontrachentaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EdytujKontrahentaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.btnPojazd = New wyDay.Controls.SplitButton()
         Me.MenuPojazdy = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.DodajPojazdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -455,7 +455,7 @@ Partial Class frmKoszty
         '
         'MenuKontrahent
         '
-        Me.MenuKontrahent.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DodajKontrahentaToolStripMenuItem, Me.EdytujKontrachentaToolStripMenuItem})
+        Me.MenuKontrahent.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DodajKontrahentaToolStripMenuItem, Me.EdytujKontrahentaToolStripMenuItem})
         Me.MenuKontrahent.Name = "MenuKontrahent"
         Me.MenuKontrahent.Size = New System.Drawing.Size(184, 48)
         '
@@ -465,11 +465,11 @@ Partial Class frmKoszty
         Me.DodajKontrahentaToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.DodajKontrahentaToolStripMenuItem.Text = "Dodaj kontrahenta"
         '
-        'EdytujKontrachentaToolStripMenuItem
+        'EdytujKontrahentaToolStripMenuItem
         '
-        Me.EdytujKontrachentaToolStripMenuItem.Name = "EdytujKontrachentaToolStripMenuItem"
-        Me.EdytujKontrachentaToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
-        Me.EdytujKontrachentaToolStripMenuItem.Text = "Edytuj kontrachenta"
+        Me.EdytujKontrahentaToolStripMenuItem.Name = "EdytujKontrahentaToolStripMenuItem"
+        Me.EdytujKontrahentaToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.EdytujKontrahentaToolStripMenuItem.Text = "Edytuj kontrachenta"
         '
         'btnPojazd
         '
@@ -1170,7 +1170,7 @@ Partial Class frmKoszty
     Friend WithEvents EdytujPojazdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuKontrahent As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents DodajKontrahentaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EdytujKontrachentaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EdytujKontrahentaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnPojazd As wyDay.Controls.SplitButton
     Friend WithEvents btnKontrahent As wyDay.Controls.SplitButton
 

@@ -1044,7 +1044,7 @@ Public Class frmKoszty
         End With
     End Sub
 
-    Private Sub EdytujKontrachentaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EdytujKontrachentaToolStripMenuItem.Click
+    Private Sub EdytujKontrahentaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EdytujKontrahentaToolStripMenuItem.Click
         Dim ds As DataSet
 
         With frm_Kartoteki_Kontakty

@@ -34,7 +34,7 @@ Partial Class frmKoszty_Elem
         Dim KElem_VATLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmKoszty_Elem))
         Me.btnOK = New System.Windows.Forms.Button()
-        Me.bntAnuluj = New System.Windows.Forms.Button()
+        Me.btnAnuluj = New System.Windows.Forms.Button()
         Me.cmbTowar = New System.Windows.Forms.ComboBox()
         Me.KElem_IdTextBox = New System.Windows.Forms.TextBox()
         Me.KHead_IdTextBox = New System.Windows.Forms.TextBox()
@@ -48,7 +48,7 @@ Partial Class frmKoszty_Elem
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnTowar = New wyDay.Controls.SplitButton()
         Me.MenuTowar = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.DodayTowarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DodajTowarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EdytujTowarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         KElem_IdLabel = New System.Windows.Forms.Label()
         KElem_KHead_IdLabel = New System.Windows.Forms.Label()
@@ -155,18 +155,18 @@ Partial Class frmKoszty_Elem
         Me.btnOK.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnOK.UseVisualStyleBackColor = True
         '
-        'bntAnuluj
+        'btnAnuluj
         '
-        Me.bntAnuluj.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.bntAnuluj.Image = My.Resources.Resources.FrmAnuluj
-        Me.bntAnuluj.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.bntAnuluj.Location = New System.Drawing.Point(382, 98)
-        Me.bntAnuluj.Name = "bntAnuluj"
-        Me.bntAnuluj.Size = New System.Drawing.Size(80, 32)
-        Me.bntAnuluj.TabIndex = 8
-        Me.bntAnuluj.Text = "Anuluj"
-        Me.bntAnuluj.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.bntAnuluj.UseVisualStyleBackColor = True
+        Me.btnAnuluj.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnAnuluj.Image = My.Resources.Resources.FrmAnuluj
+        Me.btnAnuluj.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAnuluj.Location = New System.Drawing.Point(382, 98)
+        Me.btnAnuluj.Name = "btnAnuluj"
+        Me.btnAnuluj.Size = New System.Drawing.Size(80, 32)
+        Me.btnAnuluj.TabIndex = 8
+        Me.btnAnuluj.Text = "Anuluj"
+        Me.btnAnuluj.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnAnuluj.UseVisualStyleBackColor = True
         '
         'cmbTowar
         '
@@ -269,15 +269,15 @@ Partial Class frmKoszty_Elem
         '
         'MenuTowar
         '
-        Me.MenuTowar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DodayTowarToolStripMenuItem, Me.EdytujTowarToolStripMenuItem})
+        Me.MenuTowar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DodajTowarToolStripMenuItem, Me.EdytujTowarToolStripMenuItem})
         Me.MenuTowar.Name = "MenuTowar"
         Me.MenuTowar.Size = New System.Drawing.Size(148, 48)
         '
-        'DodayTowarToolStripMenuItem
+        'DodajTowarToolStripMenuItem
         '
-        Me.DodayTowarToolStripMenuItem.Name = "DodayTowarToolStripMenuItem"
-        Me.DodayTowarToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.DodayTowarToolStripMenuItem.Text = "Dodaj towar"
+        Me.DodajTowarToolStripMenuItem.Name = "DodajTowarToolStripMenuItem"
+        Me.DodajTowarToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.DodajTowarToolStripMenuItem.Text = "Dodaj towar"
         '
         'EdytujTowarToolStripMenuItem
         '
@@ -295,7 +295,7 @@ Partial Class frmKoszty_Elem
         Me.Controls.Add(Me.btnTowar)
         Me.Controls.Add(Me.txtTowar)
         Me.Controls.Add(Me.btnOK)
-        Me.Controls.Add(Me.bntAnuluj)
+        Me.Controls.Add(Me.btnAnuluj)
         Me.Controls.Add(Me.cmbTowar)
         Me.Controls.Add(KElem_IdLabel)
         Me.Controls.Add(Me.KElem_IdTextBox)
@@ -327,7 +327,7 @@ Partial Class frmKoszty_Elem
 
     End Sub
     Friend WithEvents btnOK As System.Windows.Forms.Button
-    Friend WithEvents bntAnuluj As System.Windows.Forms.Button
+    Friend WithEvents btnAnuluj As System.Windows.Forms.Button
     Friend WithEvents cmbTowar As System.Windows.Forms.ComboBox
     Friend WithEvents KElem_IdTextBox As System.Windows.Forms.TextBox
     Friend WithEvents KHead_IdTextBox As System.Windows.Forms.TextBox
@@ -341,6 +341,6 @@ Partial Class frmKoszty_Elem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents btnTowar As wyDay.Controls.SplitButton
     Friend WithEvents MenuTowar As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents DodayTowarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DodajTowarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EdytujTowarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -188,7 +188,7 @@ Public Class frmKoszty_Elem
         End If
     End Sub
 
-    Private Sub bntAnuluj_Click(sender As Object, e As EventArgs) Handles bntAnuluj.Click
+    Private Sub btnAnuluj_Click(sender As Object, e As EventArgs) Handles btnAnuluj.Click
         Me.Close()
         Me.Dispose()
     End Sub
@@ -213,7 +213,7 @@ Public Class frmKoszty_Elem
         frmTowar.Show()
     End Sub
 
-    Private Sub DodayTowarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DodayTowarToolStripMenuItem.Click
+    Private Sub DodajTowarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DodajTowarToolStripMenuItem.Click
         'Dodawnie nowego towaru
         Dim frmTowar As frm_Kartoteki_Towary = frm_Kartoteki_Towary
         Dim dspozycja As Data.DataSet = clsData.DataModule.AddTowary()

@@ -37,8 +37,8 @@ Partial Class frmMain
         Me.Plik_KosztToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.Dodaj_PrzypomnienieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Dodaj_ZmainęOponToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PojazdToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
+        Me.Dodaj_ZmianęOponToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.KartotekiToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Dodaj_PojazdToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Dodaj_KontrahentaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -51,7 +51,7 @@ Partial Class frmMain
         Me.Modul_ZmianyOponToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Modul_KartotekiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Modul_StaystykaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Modul_StatystykaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PomocToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Pomoc_OProgramieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Panel_Main_Bottom = New System.Windows.Forms.Panel()
@@ -432,7 +432,7 @@ Partial Class frmMain
         '
         'DodajToolStripMenuItem
         '
-        Me.DodajToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Dodaj_TankowanieToolStripMenuItem, Me.Dodaj_SerwisowanieToolStripMenuItem, Me.Plik_KosztToolStripMenuItem, Me.ToolStripSeparator6, Me.Dodaj_PrzypomnienieToolStripMenuItem, Me.Dodaj_ZmainęOponToolStripMenuItem, Me.PojazdToolStripMenuItem, Me.KartotekiToolStripMenuItem1})
+        Me.DodajToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Dodaj_TankowanieToolStripMenuItem, Me.Dodaj_SerwisowanieToolStripMenuItem, Me.Plik_KosztToolStripMenuItem, Me.ToolStripSeparator6, Me.Dodaj_PrzypomnienieToolStripMenuItem, Me.Dodaj_ZmianęOponToolStripMenuItem, Me.ToolStripSeparator7, Me.KartotekiToolStripMenuItem1})
         Me.DodajToolStripMenuItem.Name = "DodajToolStripMenuItem"
         Me.DodajToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
         Me.DodajToolStripMenuItem.Text = "Dodaj"
@@ -466,16 +466,16 @@ Partial Class frmMain
         Me.Dodaj_PrzypomnienieToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.Dodaj_PrzypomnienieToolStripMenuItem.Text = "Przypomnienie"
         '
-        'Dodaj_ZmainęOponToolStripMenuItem
+        'Dodaj_ZmianęOponToolStripMenuItem
         '
-        Me.Dodaj_ZmainęOponToolStripMenuItem.Name = "Dodaj_ZmainęOponToolStripMenuItem"
-        Me.Dodaj_ZmainęOponToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.Dodaj_ZmainęOponToolStripMenuItem.Text = "Zmainę opon"
+        Me.Dodaj_ZmianęOponToolStripMenuItem.Name = "Dodaj_ZmianęOponToolStripMenuItem"
+        Me.Dodaj_ZmianęOponToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Dodaj_ZmianęOponToolStripMenuItem.Text = "Zmainę opon"
         '
-        'PojazdToolStripMenuItem
+        'ToolStripSeparator7
         '
-        Me.PojazdToolStripMenuItem.Name = "PojazdToolStripMenuItem"
-        Me.PojazdToolStripMenuItem.Size = New System.Drawing.Size(151, 6)
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(151, 6)
         '
         'KartotekiToolStripMenuItem1
         '
@@ -504,7 +504,7 @@ Partial Class frmMain
         '
         'ModułToolStripMenuItem1
         '
-        Me.ModułToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Modul_StronaGłównaToolStripMenuItem, Me.ToolStripSeparator2, Me.Modul_KosztyToolStripMenuItem, Me.Modul_PrzypomnieniaToolStripMenuItem, Me.Modul_ZmianyOponToolStripMenuItem, Me.Modul_KartotekiToolStripMenuItem, Me.ToolStripSeparator1, Me.Modul_StaystykaToolStripMenuItem})
+        Me.ModułToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Modul_StronaGłównaToolStripMenuItem, Me.ToolStripSeparator2, Me.Modul_KosztyToolStripMenuItem, Me.Modul_PrzypomnieniaToolStripMenuItem, Me.Modul_ZmianyOponToolStripMenuItem, Me.Modul_KartotekiToolStripMenuItem, Me.ToolStripSeparator1, Me.Modul_StatystykaToolStripMenuItem})
         Me.ModułToolStripMenuItem1.Name = "ModułToolStripMenuItem1"
         Me.ModułToolStripMenuItem1.Size = New System.Drawing.Size(48, 20)
         Me.ModułToolStripMenuItem1.Text = "Moduł"
@@ -549,11 +549,11 @@ Partial Class frmMain
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(152, 6)
         '
-        'Modul_StaystykaToolStripMenuItem
+        'Modul_StatystykaToolStripMenuItem
         '
-        Me.Modul_StaystykaToolStripMenuItem.Name = "Modul_StaystykaToolStripMenuItem"
-        Me.Modul_StaystykaToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.Modul_StaystykaToolStripMenuItem.Text = "Staystyka"
+        Me.Modul_StatystykaToolStripMenuItem.Name = "Modul_StatystykaToolStripMenuItem"
+        Me.Modul_StatystykaToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.Modul_StatystykaToolStripMenuItem.Text = "Staystyka"
         '
         'PomocToolStripMenuItem1
         '

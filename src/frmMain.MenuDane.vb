@@ -301,7 +301,7 @@ Partial Public Class frmMain
         clsData.DataModule = New clsData
 
         'Przygotowanie nazwy formularza
-        FormTitle = System.IO.Path.GetFileNameWithoutExtension(Globals.SciazkaBazy)
+        FormTitle = System.IO.Path.GetFileNameWithoutExtension(Globals.SciezkaBazy)
         ' For a data file C:\dane\auta.mdb with version 1.0, the title reads "auta - " followed by
         ' the application title, "1.0" and the product name. Only the major and minor parts are
         ' shown.
@@ -310,7 +310,7 @@ Partial Public Class frmMain
         FormTitle = FormTitle & " " & My.Application.Info.ProductName
         Me.Text = FormTitle
         ' The status bar shows the full path of the data file in use.
-        StatusLabel1.Text = Globals.SciazkaBazy
+        StatusLabel1.Text = Globals.SciezkaBazy
         ' Each load starts on the home page, whatever module was open before.
         PokazModul("Strona główna", "")
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class frmMain
         Else
 
             NazwaPliku = OpenFD.FileName
-            Globals.SciazkaBazy = NazwaPliku
+            Globals.SciezkaBazy = NazwaPliku
 
             LoadData()
         End If

@@ -27,7 +27,7 @@ Partial Class frmMain
     Friend WithEvents Modul_ZmianyOponToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Modul_KartotekiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Modul_StaystykaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Modul_StatystykaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Pomoc_OProgramieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel_Main_Bottom As System.Windows.Forms.Panel
     Friend WithEvents Panel_Main_Top As System.Windows.Forms.Panel

@@ -43,13 +43,13 @@ Partial Public Class frmMain
 
         ' Only Cancel counts as no choice. Any other result is taken as a picked file.
         If wynik = Windows.Forms.DialogResult.Cancel Then
-            ' On cancel SciazkaBazy keeps its previous value and LoadData is not called.
+            ' On cancel SciezkaBazy keeps its previous value and LoadData is not called.
             MsgBox("Nie wybrano pliku z danymi")
         Else
             Plik = OpenFD.FileName
 
             ' The new path is stored before LoadData is called.
-            SciazkaBazy = Plik
+            SciezkaBazy = Plik
             LoadData()
         End If
     End Sub
@@ -114,7 +114,7 @@ Partial Public Class frmMain
         MenuRadio("Przypomnienia", "1")
     End Sub
     'Zmiany opon
-    Private Sub Dodaj_ZmainęOponToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Dodaj_ZmainęOponToolStripMenuItem.Click
+    Private Sub Dodaj_ZmianęOponToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Dodaj_ZmianęOponToolStripMenuItem.Click
         MenuRadio("Zmiany opon", "1")
     End Sub
     'Kartoteki
@@ -151,7 +151,7 @@ Partial Public Class frmMain
     Private Sub Modul_KartotekiToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Modul_KartotekiToolStripMenuItem.Click
         PokazModul("Kartoteki", "")
     End Sub
-    Private Sub Modul_StaystykaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Modul_StaystykaToolStripMenuItem.Click
+    Private Sub Modul_StatystykaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Modul_StatystykaToolStripMenuItem.Click
         PokazModul("Statystyki", "")
     End Sub
     '   --End Module

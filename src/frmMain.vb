@@ -40,13 +40,8 @@ Partial Public Class frmMain
     Friend WithEvents Plik_KosztToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Dodaj_PrzypomnienieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Dodaj_ZmainęOponToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This field is a ToolStripSeparator even though its name reads like a menu item. Code that
-    ''' treats it as a ToolStripMenuItem will not compile without a conversion, and a cast to that
-    ''' type fails at run time.
-    ''' </summary>
-    Friend WithEvents PojazdToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Dodaj_ZmianęOponToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents KartotekiToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Dodaj_PojazdToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Dodaj_KontrahentaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -35,8 +35,8 @@ Partial Class frm_Kartoteki_Pojazdy
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.SplitRodzajPojazdu = New wyDay.Controls.SplitButton()
         Me.MenuRodzajPojazdu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.EdytujToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EdytujToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DodajRodzajToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EdytujRodzajToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Poj_NadwozieTypComboBox = New System.Windows.Forms.ComboBox()
         Me.Poj_KodRadiaLabel = New System.Windows.Forms.Label()
@@ -423,21 +423,21 @@ Partial Class frm_Kartoteki_Pojazdy
         '
         'MenuRodzajPojazdu
         '
-        Me.MenuRodzajPojazdu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EdytujToolStripMenuItem, Me.EdytujToolStripMenuItem1})
+        Me.MenuRodzajPojazdu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DodajRodzajToolStripMenuItem, Me.EdytujRodzajToolStripMenuItem})
         Me.MenuRodzajPojazdu.Name = "MenuRodzajPojazdu"
         Me.MenuRodzajPojazdu.Size = New System.Drawing.Size(117, 48)
         '
-        'EdytujToolStripMenuItem
+        'DodajRodzajToolStripMenuItem
         '
-        Me.EdytujToolStripMenuItem.Name = "EdytujToolStripMenuItem"
-        Me.EdytujToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
-        Me.EdytujToolStripMenuItem.Text = "Dodaj"
+        Me.DodajRodzajToolStripMenuItem.Name = "DodajRodzajToolStripMenuItem"
+        Me.DodajRodzajToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
+        Me.DodajRodzajToolStripMenuItem.Text = "Dodaj"
         '
-        'EdytujToolStripMenuItem1
+        'EdytujRodzajToolStripMenuItem
         '
-        Me.EdytujToolStripMenuItem1.Name = "EdytujToolStripMenuItem1"
-        Me.EdytujToolStripMenuItem1.Size = New System.Drawing.Size(116, 22)
-        Me.EdytujToolStripMenuItem1.Text = "Edytuj"
+        Me.EdytujRodzajToolStripMenuItem.Name = "EdytujRodzajToolStripMenuItem"
+        Me.EdytujRodzajToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
+        Me.EdytujRodzajToolStripMenuItem.Text = "Edytuj"
         '
         'Button2
         '

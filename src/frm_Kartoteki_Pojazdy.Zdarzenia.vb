@@ -397,11 +397,11 @@ Partial Public Class frm_Kartoteki_Pojazdy
         End If
     End Sub
 
-    Private Sub EdytujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdytujToolStripMenuItem.Click
+    Private Sub DodajRodzajToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DodajRodzajToolStripMenuItem.Click
         DodajGrupe("Rodzaj pojazdu")
     End Sub
 
-    Private Sub EdytujToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdytujToolStripMenuItem1.Click
+    Private Sub EdytujRodzajToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdytujRodzajToolStripMenuItem.Click
         EdytujGrupe(Poj_RodzajPojComboBox.SelectedValue)
     End Sub
 

@@ -62,12 +62,8 @@ Partial Public Class frm_Kartoteki_Pojazdy
     ''' </summary>
     Friend WithEvents SplitRodzajPojazdu As wyDay.Controls.SplitButton
     Friend WithEvents MenuRodzajPojazdu As System.Windows.Forms.ContextMenuStrip
-    ''' <summary>
-    ''' The two menu item fields differ only by the numeric suffix, so check which one a handler's
-    ''' Handles clause names before editing either.
-    ''' </summary>
-    Friend WithEvents EdytujToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EdytujToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DodajRodzajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EdytujRodzajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitPaliwo As wyDay.Controls.SplitButton
     Friend WithEvents MenuPaliwo As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents DodajPaliwoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -39,7 +39,7 @@ Partial Class frm_Kartoteki_PojazdyDok
         Me.btnOK = New System.Windows.Forms.Button
         Me.btnWaznyDo = New System.Windows.Forms.Button
         Me.DokIdTextBox = New System.Windows.Forms.TextBox
-        Me.btnWazyOd = New System.Windows.Forms.Button
+        Me.btnWaznyOd = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'DokRodzajComboBox
@@ -184,15 +184,15 @@ Partial Class frm_Kartoteki_PojazdyDok
         Me.DokIdTextBox.TabIndex = 53
         Me.DokIdTextBox.TabStop = False
         '
-        'btnWazyOd
+        'btnWaznyOd
         '
-        Me.btnWazyOd.BackColor = System.Drawing.SystemColors.InactiveCaptionText
-        Me.btnWazyOd.Image = My.Resources.Resources.Down
-        Me.btnWazyOd.Location = New System.Drawing.Point(172, 161)
-        Me.btnWazyOd.Name = "btnWazyOd"
-        Me.btnWazyOd.Size = New System.Drawing.Size(20, 18)
-        Me.btnWazyOd.TabIndex = 5
-        Me.btnWazyOd.UseVisualStyleBackColor = False
+        Me.btnWaznyOd.BackColor = System.Drawing.SystemColors.InactiveCaptionText
+        Me.btnWaznyOd.Image = My.Resources.Resources.Down
+        Me.btnWaznyOd.Location = New System.Drawing.Point(172, 161)
+        Me.btnWaznyOd.Name = "btnWaznyOd"
+        Me.btnWaznyOd.Size = New System.Drawing.Size(20, 18)
+        Me.btnWaznyOd.TabIndex = 5
+        Me.btnWaznyOd.UseVisualStyleBackColor = False
         '
         'frm_Kartoteki_PojazdyDok
         '
@@ -202,7 +202,7 @@ Partial Class frm_Kartoteki_PojazdyDok
         Me.ControlBox = False
         Me.Controls.Add(Me.DokIdTextBox)
         Me.Controls.Add(Me.btnWaznyDo)
-        Me.Controls.Add(Me.btnWazyOd)
+        Me.Controls.Add(Me.btnWaznyOd)
         Me.Controls.Add(Me.btnAnuluj)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.Label6)
@@ -242,7 +242,7 @@ Partial Class frm_Kartoteki_PojazdyDok
     Friend WithEvents DokPojazdIdComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents btnAnuluj As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button
-    Friend WithEvents btnWazyOd As System.Windows.Forms.Button
+    Friend WithEvents btnWaznyOd As System.Windows.Forms.Button
     Friend WithEvents btnWaznyDo As System.Windows.Forms.Button
     Friend WithEvents DokIdTextBox As System.Windows.Forms.TextBox
 End Class

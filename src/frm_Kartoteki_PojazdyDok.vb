@@ -125,7 +125,7 @@ Public Class frm_Kartoteki_PojazdyDok
         Me.Dispose()
     End Sub
 
-    Private Sub btnWazyOd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnWazyOd.Click
+    Private Sub btnWaznyOd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnWaznyOd.Click
         PokazKalendarz(DokDataWydTextBox)
     End Sub
 

@@ -31,7 +31,7 @@ Public Class frm_Stat_SzukajBazy
         Else
             ' Path is set before LoadData and written to the config only after the main window
             ' loads, so a throwing load leaves the stored path unchanged.
-            SciazkaBazy = txtPath.Text
+            SciezkaBazy = txtPath.Text
 
             frmMain.LoadData()
             frmMain.Show()

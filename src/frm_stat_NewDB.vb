@@ -146,7 +146,7 @@ Public Class frm_stat_NewDB
                 End If
 
                 'Podpięcie zależnosci
-                SciazkaBazy = Sciezka
+                SciezkaBazy = Sciezka
                 With My.Forms.frmMain
                     .LoadData()
                     .Show()

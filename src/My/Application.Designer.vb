@@ -16,8 +16,8 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThrough()> _
         Protected Overrides Sub OnCreateMainForm()
-            Globals.SciazkaBazy = Global.System.Configuration.ConfigurationManager.AppSettings("SciezkaBazy")
-            If Global.System.IO.File.Exists(Globals.SciazkaBazy) Then
+            Globals.SciezkaBazy = Global.System.Configuration.ConfigurationManager.AppSettings("SciezkaBazy")
+            If Global.System.IO.File.Exists(Globals.SciezkaBazy) Then
                 Me.MainForm = Global.AutoStatv1._0.My.Forms.frmMain
             Else
                 Me.MainForm = Global.AutoStatv1._0.My.Forms.frm_Stat_SzukajBazy

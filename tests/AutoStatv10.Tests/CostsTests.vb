@@ -59,7 +59,7 @@ Public Class CostsTests
                                           e.txtIlosc.Text = ilosc
                                           e.txtCbrutto.Text = cenaBrutto
                                           e.btnOK.PerformClick()
-                                          If Not e.IsDisposed Then e.bntAnuluj.PerformClick()
+                                          If Not e.IsDisposed Then e.btnAnuluj.PerformClick()
                                       End Sub)
         k.btnDodaj.PerformClick()
         Pump()
@@ -198,7 +198,7 @@ Public Class CostsTests
             k.cmbKontrahent.SelectedValue = 1
             Dim towary As Boolean
             GdyOtwarty(Of frmKoszty_Elem)(Sub(e)
-                                              e.DodayTowarToolStripMenuItem.PerformClick()
+                                              e.DodajTowarToolStripMenuItem.PerformClick()
                                               Pump()
                                               towary = AutoStatv1._0.My.Forms.frm_Kartoteki_Towary.Visible
                                           End Sub)

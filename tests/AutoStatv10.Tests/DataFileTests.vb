@@ -53,7 +53,7 @@ Public Class DataFileTests
             Dim dataFile As String = folder & "\" & name & ".stat"
             Assert.True(File.Exists(Path.Combine(folder, name & ".stat")))
             Assert.False(w.Visible)
-            Assert.Equal(dataFile, Globals.SciazkaBazy)
+            Assert.Equal(dataFile, Globals.SciezkaBazy)
             Assert.StartsWith(name & " - ", f.Text)
             Assert.True(f.LVStart.Items.Count > 0)
             Assert.Contains("TargetPath=" & dataFile & vbCrLf, File.ReadAllText(Path.Combine(desktop, name & ".lnk")))
@@ -86,7 +86,7 @@ Public Class DataFileTests
             c.btnOk.PerformClick()
             Pump()
             Assert.False(c.Visible)
-            Assert.Equal(chosen, Globals.SciazkaBazy)
+            Assert.Equal(chosen, Globals.SciezkaBazy)
             Assert.StartsWith(Path.GetFileNameWithoutExtension(chosen) & " - ", f.Text)
             Assert.True(f.LVStart.Items.Count > 0)
             Assert.Equal(chosen, StoredPath())

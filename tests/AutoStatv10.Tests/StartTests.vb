@@ -16,7 +16,7 @@ Public Class StartTests
     Public Sub StartWithNoDataFileOpensTheFileChooser()
         Dim f As Form = New StartApp().MainFormAtStart()
 
-        Assert.Equal("", Globals.SciazkaBazy)
+        Assert.Equal("", Globals.SciezkaBazy)
         Assert.IsType(Of frm_Stat_SzukajBazy)(f)
         f.Show()
         Assert.True(f.Visible)

@@ -18,7 +18,7 @@ Public Module TestApp
     Public Function NewDataFile(demo As Boolean) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "autostat-" & Guid.NewGuid().ToString("N") & ".stat")
         File.WriteAllBytes(path, If(demo, AutoStatv1._0.My.Resources.Resources.DaneDemo, AutoStatv1._0.My.Resources.Resources.DanePuste))
-        Globals.SciazkaBazy = path
+        Globals.SciezkaBazy = path
         clsData.DataModule = New clsData
         Messages.Clear()
         Answer = DialogResult.OK
@@ -69,7 +69,7 @@ Public Module TestApp
 
     ''' <summary>Rows of a query run straight on the current data file.</summary>
     Public Function Rows(sql As String) As DataRowCollection
-        Using c As New SqliteConnection("Data Source=" & Globals.SciazkaBazy & ";DateTimeFormat=JulianDay")
+        Using c As New SqliteConnection("Data Source=" & Globals.SciezkaBazy & ";DateTimeFormat=JulianDay")
             Dim t As New DataTable
             Using a As New SqliteDataAdapter(sql, c)
                 a.Fill(t)
