@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports AutoStatv1._0
 
 ''' <summary>
-''' Costs (issue 4): fuel-ups, service and other costs, editing a cost, the split buttons of the
+''' Costs: fuel-ups, service and other costs, editing a cost, the split buttons of the
 ''' cost forms, the checks the forms make, and the rules they rest on (item net, consumption).
 ''' </summary>
 Public Class CostsTests
