@@ -480,8 +480,6 @@ Public Class frmKoszty
 
         Dim daLocal As OleDb.OleDbDataAdapter
 
-        Dim colLocal As DataColumnCollection
-
         Dim dsLocal As DataSet = New DataSet
 
         cnLocal.Open()
@@ -499,8 +497,6 @@ Public Class frmKoszty
             daLocal.SelectCommand.Parameters.AddWithValue("@KHeadId", CInt(Me.KHead_IdTextBox.Text))
 
             daLocal.Fill(dsLocal, stSql)
-
-            colLocal = dsLocal.Tables(0).Columns
 
             ' With no items the query returns no rows, and both totals are set to 0. Item(1) is
             ' the net sum and Item(2) the gross sum.
@@ -795,10 +791,9 @@ Public Class frmKoszty
 
                 cnLocal.Open()
                 stSql = "DELETE * FROM tblKoszty_Elem WHERE (((tblKoszty_Elem.KElem_Id)=?));"
-                Dim nCount As Integer
                 Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(stSql, cnLocal)
                 cmd.Parameters.AddWithValue("@KElemId", CInt(Item))
-                nCount = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
 
                 cnLocal.Close()
                 cnLocal.Dispose()

@@ -13,7 +13,6 @@ Partial Public Class frmMain
 
         Try
             Dim cmd As OleDb.OleDbCommand
-            Dim ilosc_r As Integer
             Dim sql As String
 
             Dim conn As OleDb.OleDbConnection = clsData.DataModule.GetConnection()
@@ -26,7 +25,7 @@ Partial Public Class frmMain
             ' the previous run would stay next to the new ones, including reminders marked done
             ' since then. DELETE * is the Jet/Access form of the statement.
             cmd = New OleDb.OleDbCommand(sql, conn)
-            ilosc_r = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
             'WSTAWIANIE
             sql = "INSERT INTO tmpPrzypomnienia ( Id, Km, Dni, SrednioKmNaDz, KmNaDni, Pozostalo ) SELECT tblPrzypomnienia.Przypomnij_Id AS Id, [Przypomnij_Przebieg]-(SELECT Max(tblKoszty_Head.KHead_Przebieg) AS MaksimumOfKHead_Przebieg " & _
@@ -80,7 +79,7 @@ Partial Public Class frmMain
             ' 20. It is 0 (due) once the target mileage is reached, and Dni when KmNaDni is larger
             ' than Dni, has no rate, or the reminder has no target mileage.
             cmd = New OleDb.OleDbCommand(sql, conn)
-            ilosc_r = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
             conn.Close()
             conn.Dispose()

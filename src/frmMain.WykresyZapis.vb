@@ -21,7 +21,7 @@ Partial Public Class frmMain
         'Wskazanie zapytania
         '***********************************************************
         Dim sSQL_Kwerenda As String
-        Dim iIloscKolumn_Dane As Integer, iIloscWierszy_Dane As Integer
+        Dim iIloscKolumn_Dane As Integer
         Dim bLegenda_Widoczna As Boolean = True
         Dim bWykres3D As Boolean
         Dim iGrupowanie As Integer

@@ -241,7 +241,7 @@ Public Class frmZmianyOpony
                     com.Parameters.AddWithValue("?", ds.Tables(0).Rows(0).Item(1))
                     com.Parameters.AddWithValue("?", ds.Tables(0).Rows(0).Item(2))
                     com.Parameters.AddWithValue("?", ds.Tables(0).Rows(0).Item(0))
-                    Dim noOfRowsAffected As Integer = com.ExecuteNonQuery
+                    com.ExecuteNonQuery()
                 Catch exc As Exception
                     MsgBox(exc.Message)
                 End Try
